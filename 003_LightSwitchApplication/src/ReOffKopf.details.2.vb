@@ -8,46 +8,6 @@ Partial Public NotInheritable Class ReOffKopf
 
         Partial Friend Class PropertySetProperties
 
-            ''' <summary>
-            ''' Inside this class the names Patient, ModusTarif, MWST, Garant, Zahlungskonditionen
-            ''' and Numbers refer to these shared entry fields, not to the entity types. That is why
-            ''' every type below is written with Global.LightSwitchApplication; dropping the prefix
-            ''' would bind to the field instead of the type. DebuggerBrowsable Never keeps these
-            ''' fields out of debugger variable windows.
-            ''' </summary>
-            <Global.System.Diagnostics.DebuggerBrowsable(Global.System.Diagnostics.DebuggerBrowsableState.Never)> _
-            Public Shared ReadOnly Patient As _
-                Global.Microsoft.LightSwitch.Details.Framework.EntityReferenceProperty(Of ReOffKopf, ReOffKopf.DetailsClass, Global.LightSwitchApplication.Patient).Entry
-
-            <Global.System.Diagnostics.DebuggerBrowsable(Global.System.Diagnostics.DebuggerBrowsableState.Never)> _
-            Public Shared ReadOnly ModusTarif As _
-                Global.Microsoft.LightSwitch.Details.Framework.EntityReferenceProperty(Of ReOffKopf, ReOffKopf.DetailsClass, Global.LightSwitchApplication.ModusTarif).Entry
-
-            <Global.System.Diagnostics.DebuggerBrowsable(Global.System.Diagnostics.DebuggerBrowsableState.Never)> _
-            Public Shared ReadOnly MWST As _
-                Global.Microsoft.LightSwitch.Details.Framework.EntityReferenceProperty(Of ReOffKopf, ReOffKopf.DetailsClass, Global.LightSwitchApplication.MWST).Entry
-
-            <Global.System.Diagnostics.DebuggerBrowsable(Global.System.Diagnostics.DebuggerBrowsableState.Never)> _
-            Public Shared ReadOnly Garant As _
-                Global.Microsoft.LightSwitch.Details.Framework.EntityReferenceProperty(Of ReOffKopf, ReOffKopf.DetailsClass, Global.LightSwitchApplication.Garant).Entry
-
-            <Global.System.Diagnostics.DebuggerBrowsable(Global.System.Diagnostics.DebuggerBrowsableState.Never)> _
-            Public Shared ReadOnly Zahlungskonditionen As _
-                Global.Microsoft.LightSwitch.Details.Framework.EntityReferenceProperty(Of ReOffKopf, ReOffKopf.DetailsClass, Global.LightSwitchApplication.Zahlungskonditionen).Entry
-
-            ''' <summary>
-            ''' This is a collection entry, not a reference entry, so it has no get, set or
-            ''' read-only hooks. It only exposes the line items through the two enumerating
-            ''' functions below.
-            ''' </summary>
-            <Global.System.Diagnostics.DebuggerBrowsable(Global.System.Diagnostics.DebuggerBrowsableState.Never)> _
-            Public Shared ReadOnly ReOffPosCollection As _
-                Global.Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ReOffKopf, ReOffKopf.DetailsClass, Global.LightSwitchApplication.ReOffPos).Entry
-
-            <Global.System.Diagnostics.DebuggerBrowsable(Global.System.Diagnostics.DebuggerBrowsableState.Never)> _
-            Public Shared ReadOnly Numbers As _
-                Global.Microsoft.LightSwitch.Details.Framework.EntityReferenceProperty(Of ReOffKopf, ReOffKopf.DetailsClass, Global.LightSwitchApplication.Numbers).Entry
-
             Private Shared Sub _SubtotBez5_Stub( _
                     c As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, ReOffKopf.DetailsClass, String).Data), _
                     d As ReOffKopf.DetailsClass, sf As Object)

@@ -18,7 +18,7 @@ Namespace Implementation
                     ByVal applicationDefinition As Microsoft.LightSwitch.Model.IApplicationDefinition) _
                     As Microsoft.LightSwitch.Client.IClientApplication
             ' Each call builds a new Application around the given definition.
-            Return New LightSwitchApplication.Implementation.Application(applicationDefinition)
+            Return New LightSwitchApplication.Application(applicationDefinition)
         End Function
     End Class
 End Namespace
@@ -37,7 +37,7 @@ Namespace Implementation
 
         Public Overrides Function GetModule(ByVal moduleDefinition As Microsoft.LightSwitch.Model.IModuleDefinition) As Microsoft.LightSwitch.IModule
             ' The definition is ignored. Every request receives the single current Application.
-            Return LightSwitchApplication.Implementation.Application.Current
+            Return LightSwitchApplication.Application.Current
 
         End Function
     End Class
