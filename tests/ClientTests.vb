@@ -145,14 +145,18 @@ Public Class ClientTests
         Dim data = _ws.ApplicationData
         Dim keller As New Garant(data.GarantSet) With {.Nachname = "Keller", .Vorname = "Eva"}
         Dim meier As New Mitarbeiter(data.MitarbeiterSet) With {.Nachname = "Meier", .Vorname = "Anna"}
+        Dim huber As New Mitarbeiter(data.MitarbeiterSet) With {.Nachname = "Huber"}
         Dim switzerland As New Country(data.CountrySet) With {.Code = "CH", .Bezeichnung = "Schweiz"}
+        Dim unnamed As New Country(data.CountrySet) With {.Code = "CH"}
         data.SaveChanges()
         Dim stored = New DataWorkspace().ApplicationData
 
         Assert.Equal("Versicherung AG Postfach 5 4000 Basel", stored.GarantSet_Single(r.G.Id).FullName)
         Assert.Equal("Keller Eva", stored.GarantSet_Single(keller.Id).FullName)
         Assert.Equal("Meier Anna", stored.MitarbeiterSet_Single(meier.Id).FullName)
+        Assert.Equal("Huber ", stored.MitarbeiterSet_Single(huber.Id).FullName)
         Assert.Equal("8001 Zürich", stored.ZipCodeSet_Single(r.Z1.Id).Plz_Ort)
         Assert.Equal("CH Schweiz", stored.CountrySet_Single(switzerland.Id).Code_Land)
+        Assert.Equal("CH ", stored.CountrySet_Single(unnamed.Id).Code_Land)
     End Sub
 End Class
