@@ -44,32 +44,7 @@ Namespace Microsoft.LightSwitch.Details.Framework.Server
     End Class
 
     Public MustInherit Class ServerApplicationDetails(Of TApplication, TDetails, TPropertySet, TCommandSet, TMethodSet)
-        Inherits ServerApplicationDetails(Of TApplication, TDetails)
-
-        Private _properties As TPropertySet
-        Private _commands As TCommandSet
-        Private _methods As TMethodSet
-
-        Public ReadOnly Property Properties As TPropertySet
-            Get
-                If _properties Is Nothing Then _properties = DetailsSet.Create(Of TPropertySet)(Me)
-                Return _properties
-            End Get
-        End Property
-
-        Public ReadOnly Property Commands As TCommandSet
-            Get
-                If _commands Is Nothing Then _commands = DetailsSet.Create(Of TCommandSet)(Me)
-                Return _commands
-            End Get
-        End Property
-
-        Public ReadOnly Property Methods As TMethodSet
-            Get
-                If _methods Is Nothing Then _methods = DetailsSet.Create(Of TMethodSet)(Me)
-                Return _methods
-            End Get
-        End Property
+        Inherits ApplicationDetails(Of TApplication, TDetails, TPropertySet, TCommandSet, TMethodSet)
     End Class
 
     Public MustInherit Class ServerApplicationPropertySet(Of TApplication, TDetails)
@@ -146,36 +121,8 @@ Namespace Microsoft.LightSwitch.Details.Framework.Client
     End Class
 
     Public MustInherit Class ClientApplicationDetails(Of TApplication, TDetails, TPropertySet, TCommandSet, TMethodSet)
-        Inherits ClientApplicationDetails(Of TApplication, TDetails)
+        Inherits ApplicationDetails(Of TApplication, TDetails, TPropertySet, TCommandSet, TMethodSet)
         Implements LightSwitch.Details.Client.IClientApplicationDetails
-
-        Private _properties As TPropertySet
-        Private _commands As TCommandSet
-        Private _methods As TMethodSet
-
-        Protected Sub New()
-        End Sub
-
-        Public ReadOnly Property Properties As TPropertySet
-            Get
-                If _properties Is Nothing Then _properties = DetailsSet.Create(Of TPropertySet)(Me)
-                Return _properties
-            End Get
-        End Property
-
-        Public ReadOnly Property Commands As TCommandSet
-            Get
-                If _commands Is Nothing Then _commands = DetailsSet.Create(Of TCommandSet)(Me)
-                Return _commands
-            End Get
-        End Property
-
-        Public ReadOnly Property Methods As TMethodSet
-            Get
-                If _methods Is Nothing Then _methods = DetailsSet.Create(Of TMethodSet)(Me)
-                Return _methods
-            End Get
-        End Property
 
         Public Sub InvokeMethod(method As Object, ParamArray args As Object()) Implements LightSwitch.Details.Client.IClientApplicationDetails.InvokeMethod
             DirectCast(method, IApplicationMethod).Invoke(args)

@@ -61,10 +61,13 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
             Return entry.GetItem(Details)
         End Function
 
-        Friend Shared Function Create(Of TSet)(details As Object) As TSet
-            Dim result = Activator.CreateInstance(GetType(TSet))
-            DirectCast(result, DetailsSet).Details = details
-            Return DirectCast(result, TSet)
+        ''' <summary>The set kept in the field, created for the details object on first use.</summary>
+        Friend Shared Function [Of](Of TSet)(ByRef field As TSet, details As Object) As TSet
+            If field Is Nothing Then
+                field = DirectCast(Activator.CreateInstance(GetType(TSet)), TSet)
+                DirectCast(CObj(field), DetailsSet).Details = details
+            End If
+            Return field
         End Function
     End Class
 
@@ -132,12 +135,16 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
     Public MustInherit Class EntityPropertyEntry(Of TEntity, TDetails)
         Inherits DetailsEntry(Of TDetails)
 
-        Protected Sub New(name As String, stub As DetailsStub(Of TDetails, DetailsItem.Data))
+        Private ReadOnly _validate As Action(Of TEntity, EntityValidationResultsBuilder)
+
+        Protected Sub New(name As String, stub As DetailsStub(Of TDetails, DetailsItem.Data), validate As Action(Of TEntity, EntityValidationResultsBuilder))
             MyBase.New(name, stub)
+            _validate = validate
             EntityDetails(Of TEntity, TDetails).PropertyEntries.Add(Me)
         End Sub
 
-        Friend Overridable Sub Validate(entity As TEntity, results As EntityValidationResultsBuilder)
+        Friend Sub Validate(entity As TEntity, results As EntityValidationResultsBuilder)
+            If _validate IsNot Nothing Then _validate(entity, results)
         End Sub
     End Class
 
@@ -347,22 +354,19 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
 
         Public ReadOnly Property Properties As TPropertySet
             Get
-                If _properties Is Nothing Then _properties = DetailsSet.Create(Of TPropertySet)(Me)
-                Return _properties
+                Return DetailsSet.Of(_properties, Me)
             End Get
         End Property
 
         Public ReadOnly Property Commands As TCommandSet
             Get
-                If _commands Is Nothing Then _commands = DetailsSet.Create(Of TCommandSet)(Me)
-                Return _commands
+                Return DetailsSet.Of(_commands, Me)
             End Get
         End Property
 
         Public ReadOnly Property Methods As TMethodSet
             Get
-                If _methods Is Nothing Then _methods = DetailsSet.Create(Of TMethodSet)(Me)
-                Return _methods
+                Return DetailsSet.Of(_methods, Me)
             End Get
         End Property
 
@@ -415,15 +419,13 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
 
         Public ReadOnly Property Properties As TPropertySet
             Get
-                If _properties Is Nothing Then _properties = DetailsSet.Create(Of TPropertySet)(Me)
-                Return _properties
+                Return DetailsSet.Of(_properties, Me)
             End Get
         End Property
 
         Public ReadOnly Property Methods As TMethodSet
             Get
-                If _methods Is Nothing Then _methods = DetailsSet.Create(Of TMethodSet)(Me)
-                Return _methods
+                Return DetailsSet.Of(_methods, Me)
             End Get
         End Property
     End Class
@@ -502,39 +504,47 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
         End Property
     End Class
 
+    ''' <summary>The details of an application with its property, command and method sets.</summary>
+    Public MustInherit Class ApplicationDetails(Of TApplication, TDetails, TPropertySet, TCommandSet, TMethodSet)
+        Inherits ApplicationDetails(Of TApplication, TDetails)
+
+        Private _properties As TPropertySet
+        Private _commands As TCommandSet
+        Private _methods As TMethodSet
+
+        Public ReadOnly Property Properties As TPropertySet
+            Get
+                Return DetailsSet.Of(_properties, Me)
+            End Get
+        End Property
+
+        Public ReadOnly Property Commands As TCommandSet
+            Get
+                Return DetailsSet.Of(_commands, Me)
+            End Get
+        End Property
+
+        Public ReadOnly Property Methods As TMethodSet
+            Get
+                Return DetailsSet.Of(_methods, Me)
+            End Get
+        End Property
+    End Class
+
     Public Class ApplicationCommand(Of TApplication, TDetails)
         Inherits DetailsItem
-
-        Private ReadOnly _entry As Entry
-        Private ReadOnly _details As TDetails
-
-        Private Sub New(entry As Entry, details As TDetails)
-            _entry = entry
-            _details = details
-        End Sub
 
         Public Class Entry
             Inherits DetailsEntry(Of TDetails)
 
-            Private ReadOnly _createExecutableObject As Func(Of TDetails, IExecutable)
-
             Public Sub New(name As String, stub As DetailsStub(Of TDetails, DetailsItem.Data), createExecutableObject As Func(Of TDetails, IExecutable))
                 MyBase.New(name, stub)
-                _createExecutableObject = createExecutableObject
             End Sub
 
             Friend Overrides Function CreateItem(d As TDetails) As DetailsItem
-                Return New ApplicationCommand(Of TApplication, TDetails)(Me, d)
-            End Function
-
-            Friend Function CreateExecutableObject(d As TDetails) As IExecutable
-                Return _createExecutableObject(d)
+                Return New ApplicationCommand(Of TApplication, TDetails)
             End Function
         End Class
-
-        Public Sub Execute()
-            _entry.CreateExecutableObject(_details).Execute()
-        End Sub
     End Class
 
     ''' <summary>Runs an action when executed.</summary>
@@ -564,14 +574,12 @@ Namespace Microsoft.LightSwitch.Details.Framework
         Public Class Entry
             Inherits EntityPropertyEntry(Of TEntity, TDetails)
 
-            Private ReadOnly _validate As Action(Of TEntity, EntityValidationResultsBuilder)
             Private ReadOnly _getImplementationValue As Func(Of TDetails, TValue)
             Private ReadOnly _setImplementationValue As Action(Of TDetails, TValue)
             Private ReadOnly _onValueChanged As Action(Of TEntity)
 
             Public Sub New(name As String, stub As DetailsStub(Of TDetails, DetailsItem.Data), computeIsReadOnly As Func(Of TEntity, Boolean), validate As Action(Of TEntity, EntityValidationResultsBuilder), getImplementationValue As Func(Of TDetails, TValue), setImplementationValue As Action(Of TDetails, TValue), onValueChanged As Action(Of TEntity))
-                MyBase.New(name, stub)
-                _validate = validate
+                MyBase.New(name, stub, validate)
                 _getImplementationValue = getImplementationValue
                 _setImplementationValue = setImplementationValue
                 _onValueChanged = onValueChanged
@@ -580,10 +588,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
             Friend Overrides Function CreateItem(d As TDetails) As DetailsItem
                 Return New EntityStorageProperty(Of TEntity, TDetails, TValue)
             End Function
-
-            Friend Overrides Sub Validate(entity As TEntity, results As EntityValidationResultsBuilder)
-                _validate(entity, results)
-            End Sub
 
             Friend Function GetImplementationValue(d As TDetails) As TValue
                 Return _getImplementationValue(d)
@@ -605,22 +609,16 @@ Namespace Microsoft.LightSwitch.Details.Framework
         Public Class Entry
             Inherits EntityPropertyEntry(Of TEntity, TDetails)
 
-            Private ReadOnly _validate As Action(Of TEntity, EntityValidationResultsBuilder)
             Private ReadOnly _computeValue As Func(Of TEntity, TValue)
 
             Public Sub New(name As String, stub As DetailsStub(Of TDetails, DetailsItem.Data), validate As Action(Of TEntity, EntityValidationResultsBuilder), computeValue As Func(Of TEntity, TValue))
-                MyBase.New(name, stub)
-                _validate = validate
+                MyBase.New(name, stub, validate)
                 _computeValue = computeValue
             End Sub
 
             Friend Overrides Function CreateItem(d As TDetails) As DetailsItem
                 Return New EntityComputedProperty(Of TEntity, TDetails, TValue)
             End Function
-
-            Friend Overrides Sub Validate(entity As TEntity, results As EntityValidationResultsBuilder)
-                _validate(entity, results)
-            End Sub
 
             Friend Function ComputeValue(entity As TEntity) As TValue
                 Return _computeValue(entity)
@@ -635,7 +633,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
             Inherits EntityPropertyEntry(Of TEntity, TDetails)
             Implements IReferenceEntry
 
-            Private ReadOnly _validate As Action(Of TEntity, EntityValidationResultsBuilder)
             Private ReadOnly _getCoreImplementationValue As Func(Of TDetails, IEntityImplementation)
             Private ReadOnly _getImplementationValue As Func(Of TDetails, TValue)
             Private ReadOnly _setImplementationValue As Action(Of TDetails, TValue)
@@ -643,8 +640,7 @@ Namespace Microsoft.LightSwitch.Details.Framework
             Private ReadOnly _onValueChanged As Action(Of TEntity)
 
             Public Sub New(name As String, stub As DetailsStub(Of TDetails, DetailsItem.Data), computeIsReadOnly As Func(Of TEntity, Boolean), validate As Action(Of TEntity, EntityValidationResultsBuilder), getCoreImplementationValue As Func(Of TDetails, IEntityImplementation), getImplementationValue As Func(Of TDetails, TValue), setImplementationValue As Action(Of TDetails, TValue), refresh As Action(Of TDetails), onValueChanged As Action(Of TEntity))
-                MyBase.New(name, stub)
-                _validate = validate
+                MyBase.New(name, stub, validate)
                 _getCoreImplementationValue = getCoreImplementationValue
                 _getImplementationValue = getImplementationValue
                 _setImplementationValue = setImplementationValue
@@ -655,10 +651,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
             Friend Overrides Function CreateItem(d As TDetails) As DetailsItem
                 Return New EntityReferenceProperty(Of TEntity, TDetails, TValue)
             End Function
-
-            Friend Overrides Sub Validate(entity As TEntity, results As EntityValidationResultsBuilder)
-                _validate(entity, results)
-            End Sub
 
             Friend Function GetCoreImplementationValue(d As TDetails) As IEntityImplementation
                 Return _getCoreImplementationValue(d)
@@ -698,7 +690,7 @@ Namespace Microsoft.LightSwitch.Details.Framework
             Private ReadOnly _getEntityCollection As Func(Of TDetails, IEnumerable)
 
             Public Sub New(name As String, stub As DetailsStub(Of TDetails, DetailsItem.Data), getReferencedEntities As Func(Of TDetails, IEnumerable(Of TValue)), getEntityCollection As Func(Of TDetails, IEnumerable))
-                MyBase.New(name, stub)
+                MyBase.New(name, stub, Nothing)
                 _getReferencedEntities = getReferencedEntities
                 _getEntityCollection = getEntityCollection
             End Sub
