@@ -68,9 +68,7 @@ Namespace Microsoft.LightSwitch.Framework
 
         ''' <summary>Every entity of the set: the stored rows, read anew, and the ones added here; not the deleted ones.</summary>
         Public Function GetEnumerator() As IEnumerator(Of T) Implements IEnumerable(Of T).GetEnumerator
-            For Each implementation In DataService.Implementation.ExecuteQuery(_name, New Object() {})
-                Materialize(implementation)
-            Next
+            Load()
             Return _entities.Where(Function(e) DetailsOf(e).State <> EntityState.Deleted).ToList().GetEnumerator()
         End Function
 
@@ -105,6 +103,10 @@ Namespace Microsoft.LightSwitch.Framework
         Private Sub EnsureLoaded() Implements IEntitySet.EnsureLoaded
             If _loaded Then Return
             _loaded = True
+            Load()
+        End Sub
+
+        Private Sub Load()
             For Each implementation In DataService.Implementation.ExecuteQuery(_name, New Object() {})
                 Materialize(implementation)
             Next
