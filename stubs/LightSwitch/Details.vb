@@ -768,15 +768,24 @@ Namespace Microsoft.LightSwitch.Details.Framework
         End Class
     End Class
 
-    Public Class CreateQueryMethod(Of TDataService, TDetails, TEntity)
+    ''' <summary>A query method of one data service, which runs the query of its name on the data service's tier.</summary>
+    Public MustInherit Class DataServiceQueryMethod(Of TDataService, TDetails)
         Inherits DetailsItem
 
-        Private ReadOnly _name As String
-        Private ReadOnly _dataService As IDataServiceInternal
+        Friend ReadOnly QueryName As String
+        Friend ReadOnly DataService As IDataServiceInternal
 
-        Private Sub New(name As String, dataService As IDataServiceInternal)
-            _name = name
-            _dataService = dataService
+        Friend Sub New(queryName As String, details As TDetails)
+            Me.QueryName = queryName
+            DataService = DirectCast(CObj(details), DataServiceDetails(Of TDataService, TDetails)).DataService
+        End Sub
+    End Class
+
+    Public Class CreateQueryMethod(Of TDataService, TDetails, TEntity)
+        Inherits DataServiceQueryMethod(Of TDataService, TDetails)
+
+        Private Sub New(name As String, details As TDetails)
+            MyBase.New(name, details)
         End Sub
 
         Public Class Entry
@@ -787,25 +796,21 @@ Namespace Microsoft.LightSwitch.Details.Framework
             End Sub
 
             Friend Overrides Function CreateItem(d As TDetails) As DetailsItem
-                Return New CreateQueryMethod(Of TDataService, TDetails, TEntity)(Name, DirectCast(CObj(d), DataServiceDetails(Of TDataService, TDetails)).DataService)
+                Return New CreateQueryMethod(Of TDataService, TDetails, TEntity)(Name, d)
             End Function
         End Class
 
         Public Function CreateInvocation(ParamArray args As Object()) As MethodInvocation(Of TDataService, TDetails, IDataServiceQueryable(Of TEntity))
             Return New MethodInvocation(Of TDataService, TDetails, IDataServiceQueryable(Of TEntity))(
-                Function() New DataServiceQueryable(Of TEntity)(Function() _dataService.RunQuery(Of TEntity)(_name, args)))
+                Function() New DataServiceQueryable(Of TEntity)(Function() DataService.RunQuery(Of TEntity)(QueryName, args)))
         End Function
     End Class
 
     Public Class CreateScalarQueryMethod(Of TDataService, TDetails, TEntity)
-        Inherits DetailsItem
+        Inherits DataServiceQueryMethod(Of TDataService, TDetails)
 
-        Private ReadOnly _name As String
-        Private ReadOnly _dataService As IDataServiceInternal
-
-        Private Sub New(name As String, dataService As IDataServiceInternal)
-            _name = name
-            _dataService = dataService
+        Private Sub New(name As String, details As TDetails)
+            MyBase.New(name, details)
         End Sub
 
         Public Class Entry
@@ -816,7 +821,7 @@ Namespace Microsoft.LightSwitch.Details.Framework
             End Sub
 
             Friend Overrides Function CreateItem(d As TDetails) As DetailsItem
-                Return New CreateScalarQueryMethod(Of TDataService, TDetails, TEntity)(Name, DirectCast(CObj(d), DataServiceDetails(Of TDataService, TDetails)).DataService)
+                Return New CreateScalarQueryMethod(Of TDataService, TDetails, TEntity)(Name, d)
             End Function
         End Class
 
@@ -824,8 +829,8 @@ Namespace Microsoft.LightSwitch.Details.Framework
         Public Function CreateInvocation(ParamArray args As Object()) As MethodInvocation(Of TDataService, TDetails, TEntity)
             Return New MethodInvocation(Of TDataService, TDetails, TEntity)(
                 Function()
-                    Dim rows = _dataService.RunQuery(Of TEntity)(_name, args)
-                    If _name.EndsWith("_Single", StringComparison.Ordinal) Then Return rows.Single()
+                    Dim rows = DataService.RunQuery(Of TEntity)(QueryName, args)
+                    If QueryName.EndsWith("_Single", StringComparison.Ordinal) Then Return rows.Single()
                     Return rows.SingleOrDefault()
                 End Function)
         End Function

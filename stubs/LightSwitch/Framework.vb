@@ -27,7 +27,6 @@ Namespace Microsoft.LightSwitch.Framework
 
     Friend Interface IEntitySet
         ReadOnly Property Name As String
-        ReadOnly Property EntityType As Type
         ReadOnly Property DataService As Base.IDataServiceInternal
         ''' <summary>The entity of this set that stands for the implementation entity, created if it has none yet.</summary>
         Function Materialize(implementation As IEntityImplementation) As Object
@@ -85,12 +84,6 @@ Namespace Microsoft.LightSwitch.Framework
         Friend ReadOnly Property DataService As Base.IDataServiceInternal Implements IEntitySet.DataService
             Get
                 Return _dataService
-            End Get
-        End Property
-
-        Private ReadOnly Property EntityType As Type Implements IEntitySet.EntityType
-            Get
-                Return GetType(T)
             End Get
         End Property
 
