@@ -23,17 +23,20 @@ Public NotInheritable Partial Class FrmReOffDesigner
         ' If the dialog is cancelled, no report is loaded or assigned.
         If dia.ShowDialog() = True Then
             fs = dia.File.OpenRead()
-            rep = New Stimulsoft.Report.StiReport()
-            rep.Load(fs)
-            ' Templates must use these category and source names; the screen itself supplies the
-            ' header fields.
-            rep.RegBusinessObject("Apollo", "RgOff", Me)
-            rep.RegBusinessObject("Apollo", "Rgpos", Me.ReOffPosCollection)
-            rep.Dictionary.SynchronizeBusinessObjects(2)
-            CType(e.Control, Stimulsoft.Report.SLDesign.StiSLDesignerControl).Report = rep
-            fs.Close()
-            fs.Dispose()
-            fs = Nothing
+            Try
+                rep = New Stimulsoft.Report.StiReport()
+                rep.Load(fs)
+                ' Templates must use these category and source names; the screen itself supplies the
+                ' header fields.
+                rep.RegBusinessObject("Apollo", "RgOff", Me)
+                rep.RegBusinessObject("Apollo", "Rgpos", Me.ReOffPosCollection)
+                rep.Dictionary.SynchronizeBusinessObjects(2)
+                CType(e.Control, Stimulsoft.Report.SLDesign.StiSLDesignerControl).Report = rep
+            Finally
+                fs.Close()
+                fs.Dispose()
+                fs = Nothing
+            End Try
 
         End If
     End Sub
