@@ -57,6 +57,23 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub FailedPrintReleasesTheTemplate()
+        Host.StartServer()
+        Dim application As Object = Host.StartClient()
+        Dim ws As New DataWorkspace()
+        Dim r As New TestData(ws)
+        r.B.Anzahl = Nothing
+        ws.ApplicationData.SaveChanges()
+        application.ShowMain()
+        Dim main = DirectCast(application.ActiveScreens(0), Main)
+        main.ReOffKopfCollection.SelectedItem = main.ReOffKopfCollection.Single(Function(k) k.Id = 3)
+
+        Assert.ThrowsAny(Of Exception)(Sub() main.Print())
+        Dim template = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Visual Studio 2012\Projects\Apollo-Sample\Apollo-Denta\Report\RechnungPrivat.mrt"
+        File.Open(template, FileMode.Open, FileAccess.Read, FileShare.None).Close()
+    End Sub
+
+    <Fact>
     Public Sub PrintWithoutSelectionOpensNothing()
         Dim application = StartWithData()
         application.ShowMain()

@@ -21,6 +21,7 @@ Public Class FrmReOffPrint
     Private Sub FrmReOffPrint_Activated()
         ' The viewer may not exist yet on activation, so the report is built once ControlAvailable
         ' fires.
+        RemoveHandler Me.FindControl("ViewerControl").ControlAvailable, AddressOf Druck
         AddHandler Me.FindControl("ViewerControl").ControlAvailable, AddressOf Druck
     End Sub
     Private Sub Druck(ByVal Sender As Object, ByVal e As ControlAvailableEventArgs)
@@ -33,23 +34,26 @@ Public Class FrmReOffPrint
 
         ' Lade den Report Style
         oStream = New FileStream(sRptPath & "RechnungPrivat.mrt", FileMode.Open, FileAccess.Read)
-        oReport.Load(oStream)
+        Try
+            oReport.Load(oStream)
 
-        ' Clearing drops data sources saved in the template, so only the object registered next
-        ' feeds the report.
-        oReport.Dictionary.Clear()
-        ' Template fields must use the category "Apollo" and name "RgOff" to resolve against this
-        ' screen.
-        oReport.RegBusinessObject("Apollo", "RgOff", Me)
-        ' Must follow the registration, since columns are built from the registered object's
-        ' properties.
-        oReport.Dictionary.SynchronizeBusinessObjects()
+            ' Clearing drops data sources saved in the template, so only the object registered next
+            ' feeds the report.
+            oReport.Dictionary.Clear()
+            ' Template fields must use the category "Apollo" and name "RgOff" to resolve against this
+            ' screen.
+            oReport.RegBusinessObject("Apollo", "RgOff", Me)
+            ' Must follow the registration, since columns are built from the registered object's
+            ' properties.
+            oReport.Dictionary.SynchronizeBusinessObjects()
 
-        ' Gibt an, ob der im Bericht anzuzeigende Datensatz fertig gerendert ist, bevor der Benutzer anfangen kann; ansonsten muss der Benutzer warten, bis die anderen Seiten gerendert werden.
-        oReport.Render()
-        oStream.Close()
-        oStream.Dispose()
-        oStream = Nothing
+            ' Gibt an, ob der im Bericht anzuzeigende Datensatz fertig gerendert ist, bevor der Benutzer anfangen kann; ansonsten muss der Benutzer warten, bis die anderen Seiten gerendert werden.
+            oReport.Render()
+        Finally
+            oStream.Close()
+            oStream.Dispose()
+            oStream = Nothing
+        End Try
 
         CType(e.Control, IStiViewerControl).Report = oReport
 
