@@ -112,9 +112,9 @@ Public Property RowVersion As Byte()
     End Get
     Set(value As Byte())
     
-        ' The comparison is by reference against a fresh copy, so every non-Nothing value is
+        ' The comparison is by content, so an array equal to the stored version is not
         ' treated as a change.
-        If Object.Equals(Me.RowVersion, value) Then
+        If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
             Return
         End If
 
