@@ -123,8 +123,7 @@ Public Class ClientTests
         a.erfasst = #5/5/2010#
         Assert.Equal({26.7D, 0.076D, 2.0292D}, {a.Betrag, a.MwstProzent, a.MwstBerechnet})
         b.erfasst = #1/1/2000#
-        Assert.Equal(0D, b.MwstProzent)
-        Assert.Throws(Of InvalidOperationException)(Function() b.MwstBerechnet)
+        Assert.Equal({0D, 0D}, {b.MwstProzent, b.MwstBerechnet})
         b.Anzahl = Nothing
         Assert.Throws(Of InvalidOperationException)(Function() b.Betrag)
         Assert.Equal(0D, New ReOffPos(_ws.ApplicationData.ReOffPosSet) With {.C3 = "X"}.Betrag)

@@ -23,8 +23,10 @@ Public Class ReOffPos
 
     Private Sub MwstBerechnet_Compute(ByRef result As Decimal)
         ' Set result to the desired field value
-        Dim altProzent = (From x In Me.DataWorkspace.ApplicationData.QryMwstDetail(MWST.Id, erfasst) Select x).First
-        result = altProzent.Prozent * Betrag
+        Dim altProzent = (From x In Me.DataWorkspace.ApplicationData.QryMwstDetail(MWST.Id, erfasst) Select x).FirstOrDefault
+        If altProzent IsNot Nothing Then
+            result = altProzent.Prozent * Betrag
+        End If
     End Sub
 
     Private Sub MwstProzent_Compute(ByRef result As Decimal)
