@@ -59,10 +59,9 @@ Namespace Implementation
                 End If
             End Get
             Set
-                ' The getter returns a fresh copy, and arrays compare by reference. This early
-                ' return therefore fires only when both sides are Nothing, and every non-null
-                ' assignment raises notifications.
-                If Global.System.Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If Global.System.Collections.StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 ' The caller's array is stored as is, so later writes to it by the caller do reach

@@ -188,7 +188,7 @@ Namespace Implementation
                 End If
             End Get
             Set
-                If Object.Equals(Me.RowVersion, value)Then
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value)Then
                     Return
                 End If
                 

@@ -99,10 +99,9 @@ Namespace Implementation
                 Return Nothing
             End Get
             Set
-                ' The getter returns a fresh clone, so this comparison only matches when both
-                ' sides are Nothing. Assigning any non-null array therefore always stores it and
-                ' raises both notifications, even when its bytes are unchanged.
-                If (Object.Equals(Me.RowVersion, value) = true) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If (StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) = true) Then
                     Return
                 End If
                 ' The assigned array is stored as given, not cloned.
@@ -333,9 +332,9 @@ Namespace Implementation
                 Return Nothing
             End Get
             Set
-                ' The getter returns a clone here as well, so a non-null assignment always raises
-                ' both notifications.
-                If (Object.Equals(Me.RowVersion, value) = true) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If (StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) = true) Then
                     Return
                 End If
                 Me._RowVersion = value

@@ -51,11 +51,9 @@ Public Class Country
             End If
         End Get
         Set
-            ' For arrays Object.Equals compares references, and RowVersion returns a fresh copy.
-            ' Any non-Nothing value therefore counts as a change and raises both notifications,
-            ' even with identical bytes. Assigning Nothing when the field is already Nothing is
-            ' the only no-op.
-            If (Object.Equals(RowVersion, value) = false) Then
+            ' The comparison is by content, so an array equal to the stored version is not
+            ' treated as a change.
+            If (StructuralComparisons.StructuralEqualityComparer.Equals(RowVersion, value) = false) Then
                 ' The array is stored without copying, so the caller's array and this record share
                 ' it until the next assignment.
                 _RowVersion = value

@@ -72,10 +72,9 @@ Namespace Implementation
                 Return Nothing
             End Get
             Set
-                ' The getter hands back a fresh copy, so this comparison returns early only when
-                ' both sides are Nothing. Every non-empty assignment stores the array and raises
-                ' notifications.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 

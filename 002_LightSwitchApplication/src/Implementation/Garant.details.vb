@@ -71,11 +71,9 @@ Namespace Implementation
             End Get
             Set(value As Byte())
 
-                ' Object.Equals on two arrays compares references, and the getter returns a fresh
-                ' clone. So this early return fires only when both the stored value and the new
-                ' one are Nothing. An array with the same bytes still counts as a change and
-                ' raises both notifications.
-                If (Object.Equals(Me.RowVersion, value)) Then Return
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If (StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value)) Then Return
                 ' The array is kept as passed, not copied. Later edits to it by the caller reach
                 ' the stored row version.
                 Me._RowVersion = value

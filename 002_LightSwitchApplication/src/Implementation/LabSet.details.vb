@@ -151,10 +151,9 @@ Namespace Implementation
                 Return Nothing
             End Get
             Set(ByVal value As Byte())
-                ' The getter hands back a fresh copy, so Object.Equals compares two different
-                ' arrays here. The early return happens only when both are Nothing, and any
-                ' non-null array counts as a change, even with the same bytes.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 Me._RowVersion = value

@@ -121,11 +121,9 @@ Namespace Implementation
                 End If
             End Get
             Set(ByVal value As Byte())
-                ' Arrays compare by reference here, and the getter returns a fresh copy. So this
-                ' early return fires only when both the current and the new value are Nothing. Any
-                ' other assignment raises both change notifications, even when the bytes are
-                ' identical.
-                If (Object.Equals(Me.RowVersion, value) = true) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If (StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) = true) Then
                     Return
                 End If
                 ' The array is kept as passed in, not copied. A caller that changes it afterwards

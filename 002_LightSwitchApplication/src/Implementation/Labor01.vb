@@ -118,11 +118,9 @@ Namespace Implementation
                 End If
             End Get
             Set(value As Byte())
-                ' The getter hands out a fresh clone, so this reference comparison never matches
-                ' two non-null arrays, even when their bytes are identical. Every assignment of a
-                ' non-null array therefore stores the value and raises both notifications. Only
-                ' Nothing over Nothing returns early.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
 

@@ -67,7 +67,7 @@ Public Class LaborChild01
             Return Nothing
         End Get
         Set(ByVal value As Byte())
-            If Global.System.Object.Equals(RowVersion, value) Then
+            If Global.System.Collections.StructuralComparisons.StructuralEqualityComparer.Equals(RowVersion, value) Then
                 Return
             End If
             _RowVersion = value

@@ -46,10 +46,9 @@ Public Class Language
             End If
         End Get
         Set
-            ' Arrays compare by reference and the getter returns a fresh copy, so any non-Nothing
-            ' value is treated as a change, even with identical bytes. The array passed in is
-            ' stored without copying.
-            If (Object.Equals(RowVersion, value) = false) Then
+            ' The comparison is by content, so an array equal to the stored version is not
+            ' treated as a change. The array passed in is stored without copying.
+            If (StructuralComparisons.StructuralEqualityComparer.Equals(RowVersion, value) = false) Then
                 _RowVersion = value
                 Me.OnRowVersionChanged
                 Me.OnPropertyChanged("RowVersion")

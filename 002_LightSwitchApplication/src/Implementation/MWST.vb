@@ -127,11 +127,9 @@ Namespace Implementation
                 End If
             End Get
             Set
-                ' The getter returns a fresh copy, so this test compares two different arrays by
-                ' reference and fails whenever both are set. Assigning a byte-for-byte equal
-                ' version still stores it and raises both notifications. Only Nothing assigned
-                ' over Nothing returns early.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 ' The incoming array is stored as given, without a copy, so the caller still holds

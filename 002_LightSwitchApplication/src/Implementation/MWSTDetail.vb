@@ -86,10 +86,9 @@ Public Class MWSTDetail
             End If
         End Get
         Set(ByVal value As Byte())
-            ' The getter hands out a fresh copy, so this test returns early only when both are
-            ' Nothing; any non-Nothing array raises change notifications even when its bytes
-            ' match.
-            If Object.Equals(Me.RowVersion, value) Then
+            ' The comparison is by content, so an array equal to the stored version is not
+            ' treated as a change.
+            If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                 Return
             End If
             Me._RowVersion = value

@@ -142,11 +142,9 @@ Public Class Medikamente
         End Get
         Set(ByVal value As Byte())
 
-            ' The getter returns a fresh clone, and arrays compare by reference. So this early
-            ' return fires only when both the stored value and the new value are Nothing.
-            ' Assigning a different array with identical bytes still counts as a change and raises
-            ' both notifications.
-            If Object.Equals(RowVersion, value) Then
+            ' The comparison is by content, so an array equal to the stored version is not
+            ' treated as a change.
+            If StructuralComparisons.StructuralEqualityComparer.Equals(RowVersion, value) Then
                 Return
             End If
 

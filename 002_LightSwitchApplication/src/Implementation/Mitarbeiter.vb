@@ -185,11 +185,9 @@ Namespace Implementation
                 Return Nothing
             End Get
             Set(value As Byte())
-                ' The getter returns a fresh clone, so this compares two different array
-                ' references. Only Nothing against Nothing returns early. Any other assignment
-                ' counts as a change and raises both notifications, even when the bytes are
-                ' identical.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 ' The array passed in is stored as is, without a copy. Only the getter hands out

@@ -87,10 +87,9 @@ Namespace Implementation
                 End If
             End Get
             Set(ByVal value As Byte())
-                ' Arrays compare by reference and the getter returns a fresh copy, so this early
-                ' return happens only when both sides are Nothing. Any other assignment stores the
-                ' array and raises the change events.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 ' The passed array itself is stored, so later changes the caller makes to it alter
@@ -458,7 +457,7 @@ Namespace Implementation
                 End If
             End Get
             Set(ByVal value As Byte())
-                If Object.Equals(Me.RowVersion, value) Then
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 Me._RowVersion = value

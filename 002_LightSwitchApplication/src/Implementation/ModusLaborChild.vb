@@ -83,7 +83,7 @@ Namespace Implementation
                 Return Nothing
             End Get
             Set
-                If Object.Equals(Me.RowVersion, value) Then
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 _RowVersion = value

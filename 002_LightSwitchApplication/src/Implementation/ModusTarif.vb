@@ -133,10 +133,9 @@ Namespace Implementation
                 End If
             End Get
             Set(ByVal value As Byte())
-                ' The getter returns a fresh copy, so this compares that copy with value by
-                ' reference, and it matches only when both are Nothing. Any non-null assignment,
-                ' even with equal bytes, is stored and raises both notifications.
-                If Not Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If Not StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Me._RowVersion = value
                     Me.OnRowVersionChanged()
                     Me.OnPropertyChanged("RowVersion")

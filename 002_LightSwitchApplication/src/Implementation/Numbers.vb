@@ -113,10 +113,9 @@ Public Property RowVersion As Byte()
     End Get
     Set(value As Byte())
 
-        ' Me.RowVersion is a fresh copy and arrays compare by reference here. Any non-Nothing
-        ' value therefore counts as a change and notifies, even with identical bytes. Only Nothing
-        ' over Nothing returns early.
-        If Object.Equals(Me.RowVersion, value) Then
+        ' The comparison is by content, so an array equal to the stored version is not
+        ' treated as a change.
+        If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
             Return
         End If
 

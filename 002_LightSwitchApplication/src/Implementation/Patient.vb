@@ -32,8 +32,8 @@ Namespace Implementation
             ' CreatePatient(0, Nothing, 0, Nothing) changes no field and raises no notification.
             Dim newPatient As Patient = New Patient()
             newPatient.Id = ID
-            ' RowVersion's setter counts any non-Nothing array as a change, so this line raises
-            ' its notifications whenever rowVersion is not Nothing.
+            ' A new patient holds no RowVersion, so this line raises its notifications whenever
+            ' rowVersion is not Nothing.
             newPatient.RowVersion = rowVersion
             newPatient.Pat_id = pat_id
             newPatient.Nachname = nachname
@@ -91,10 +91,9 @@ Namespace Implementation
             <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
             <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")> _
             Set(value As Byte())
-                ' Because the getter hands back a fresh copy, this compares two different arrays
-                ' by reference. Any non-Nothing value therefore counts as a change and raises both
-                ' notifications, even with the same bytes. Only Nothing over Nothing is skipped.
-                If Object.Equals(Me.RowVersion, value) = False Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) = False Then
                     ' The array passed in is kept as it is, not copied. Only the getter copies.
                     Me._RowVersion = value
                     Me.OnRowVersionChanged()
@@ -2392,8 +2391,8 @@ Namespace Implementation
                 Return Me.RowVersion
             End Get
             Set(value As Byte())
-                ' Passes through the RowVersion setter, so any non-Nothing array counts as a
-                ' change.
+                ' Passes through the RowVersion setter, so an array equal to the stored version is
+                ' not a change.
                 Me.RowVersion = value
             End Set
         End Property

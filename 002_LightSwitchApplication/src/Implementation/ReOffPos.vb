@@ -177,11 +177,9 @@ Namespace Implementation
                 End If
             End Get
             Set
-                ' Object.Equals compares arrays by reference, and the getter returns a fresh copy
-                ' on every read. The assignment is therefore skipped only when both sides are
-                ' Nothing. Any other assignment raises the change events, even when the bytes are
-                ' identical.
-                If Object.Equals(Me.RowVersion, value) = False Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) = False Then
                     ' The caller's array is stored as it is, without a copy, so the caller must
                     ' not change it after handing it over.
                     Me._RowVersion = value

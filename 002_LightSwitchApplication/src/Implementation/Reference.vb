@@ -73,10 +73,9 @@ Namespace Implementation
                 End If
             End Get
             Set
-                ' Object.Equals compares two arrays by reference. Because the getter returns a
-                ' fresh copy, this early return is taken only when both the stored value and the
-                ' new value are Nothing.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 ' Stores the caller's array itself rather than a copy.
@@ -439,9 +438,9 @@ Namespace Implementation
                 End If
             End Get
             Set
-                ' An array compared with a fresh copy is never the same reference, so only Nothing
-                ' over Nothing returns early.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 Me._RowVersion = value

@@ -83,10 +83,9 @@ Namespace Implementation
                 End If
             End Get
             Set
-                ' The getter returns a fresh copy, and arrays compare by reference, so this check
-                ' only returns early when both sides are Nothing. Assigning any non-Nothing array
-                ' raises both notifications, even one with identical bytes.
-                If (Global.System.Object.Equals(RowVersion, value)) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If (Global.System.Collections.StructuralComparisons.StructuralEqualityComparer.Equals(RowVersion, value)) Then
                     Return
                 End If
                 ' The array is stored without copying. If the caller changes it after assigning,

@@ -72,9 +72,9 @@ Namespace Implementation
                 End If
             End Get
             Set
-                ' Object.Equals compares arrays by reference, and the getter returns a fresh copy.
-                ' This check therefore returns early only when both sides are Nothing.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 ' Stores the caller's array itself, not a copy.

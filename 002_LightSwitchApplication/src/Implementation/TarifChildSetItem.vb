@@ -63,10 +63,9 @@ Namespace Implementation
                 If _RowVersion Is Nothing Then Return Nothing Else Return CType(_RowVersion.Clone(), Byte())
             End Get
             Set(value As Byte())
-                ' The getter returns a new array and Object.Equals compares arrays by reference,
-                ' so any non-Nothing value differs here and raises change events even when its
-                ' bytes match.
-                If Object.Equals(Me.RowVersion, value) = False Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) = False Then
                     ' The passed array is stored as given, not copied.
                     Me._RowVersion = value
                     Me.OnRowVersionChanged()

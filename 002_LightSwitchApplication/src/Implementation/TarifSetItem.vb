@@ -130,11 +130,9 @@ Namespace Implementation
                 Return Nothing
             End Get
             Set(ByVal value As Byte())
-                ' Me.RowVersion returns a new clone each time, and Object.Equals on arrays
-                ' compares references. So only Nothing to Nothing counts as equal. Any other
-                ' assignment, even with identical bytes, stores the value and raises both change
-                ' events.
-                If Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     Return
                 End If
                 

@@ -102,7 +102,7 @@ Namespace Implementation
                 End If
             End Get
             Set(value As Byte())
-                If (Not Object.Equals(Me.RowVersion, value)) Then
+                If (Not StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value)) Then
                     ' The caller's array is stored as passed, without a copy. Later writes by the
                     ' caller to that same array change this record's version bytes.
                     _RowVersion = value

@@ -90,10 +90,9 @@ Namespace Implementation
                 End If
             End Get
             Set(ByVal value As Byte())
-                ' Arrays are compared by reference, and the getter returns a fresh copy. Any
-                ' non-null assignment therefore counts as a change, even with identical bytes. Two
-                ' Nothing values are the only equal case.
-                If Not Object.Equals(Me.RowVersion, value) Then
+                ' The comparison is by content, so an array equal to the stored version is not
+                ' treated as a change.
+                If Not StructuralComparisons.StructuralEqualityComparer.Equals(Me.RowVersion, value) Then
                     ' The caller's own array is stored, not a copy. Changes the caller later makes
                     ' to it show through this property.
                     Me._RowVersion = value
