@@ -5,7 +5,7 @@ Imports Xunit
 
 ''' <summary>
 ''' The client, started with the server by the host: its saves reach the server's handlers, and its computed fields read
-''' the entities the server returns (J1, J5, J6-J18).
+''' the entities the server returns.
 ''' </summary>
 Public Class ClientTests
     Private ReadOnly _ws As DataWorkspace

@@ -6,7 +6,7 @@ Imports Xunit
 
 ''' <summary>
 ''' The screens as the host shows them: Main prints the selected invoice through FrmReOffPrint, and FrmReOffDesigner
-''' loads a chosen template (J19, J20). The print template is read under HOME, which the test command points at the
+''' loads a chosen template. The print template is read under HOME, which the test command points at the
 ''' client part.
 ''' </summary>
 Public Class ScreenTests

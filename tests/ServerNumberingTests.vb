@@ -1,7 +1,7 @@
 Imports LightSwitchApplication
 Imports Xunit
 
-''' <summary>The save handlers of the server give new rows their numbers from the counter rows (J1-J5).</summary>
+''' <summary>The save handlers of the server give new rows their numbers from the counter rows.</summary>
 Public Class ServerNumberingTests
     Private ReadOnly _ws As DataWorkspace
 

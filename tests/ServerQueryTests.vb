@@ -1,7 +1,7 @@
 Imports LightSwitchApplication
 Imports Xunit
 
-''' <summary>The named queries of the server, run through the data service of a server workspace (J21-J34).</summary>
+''' <summary>The named queries of the server, run through the data service of a server workspace.</summary>
 Public Class ServerQueryTests
     Private ReadOnly _ws As DataWorkspace
 
