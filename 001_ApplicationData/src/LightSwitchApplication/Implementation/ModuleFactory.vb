@@ -1,4 +1,3 @@
-Imports ModuleFactoryExportAttribute = System.ComponentModel.Composition.ExportAttribute
 
 
 Namespace LightSwitchApplication.Implementation
@@ -7,7 +6,7 @@ Namespace LightSwitchApplication.Implementation
   ''' Registered under the module name "LightSwitchServiceApplication" with Shared policy, so one
   ''' factory instance serves every request.
   ''' </summary>
-  <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Never), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "11.0.0.0"), ModuleFactoryExport(GetType(Global.Microsoft.LightSwitch.IModuleFactory)), Global.System.ComponentModel.Composition.PartCreationPolicyAttribute(Global.System.ComponentModel.Composition.CreationPolicy.Shared), Global.Microsoft.LightSwitch.Framework.Base.ModuleFactoryAttribute("LightSwitchServiceApplication")> _
+  <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Never), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "11.0.0.0"), Global.System.ComponentModel.Composition.ExportAttribute(GetType(Global.Microsoft.LightSwitch.IModuleFactory)), Global.System.ComponentModel.Composition.PartCreationPolicyAttribute(Global.System.ComponentModel.Composition.CreationPolicy.Shared), Global.Microsoft.LightSwitch.Framework.Base.ModuleFactoryAttribute("LightSwitchServiceApplication")> _
   Public NotInheritable Class ModuleFactory
     Inherits Global.Microsoft.LightSwitch.Framework.Base.ModuleFactory
 
