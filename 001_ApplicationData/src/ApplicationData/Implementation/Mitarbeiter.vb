@@ -1011,7 +1011,7 @@ Public Class Mitarbeiter
     ''' <summary>
     ''' Returns Nothing until Initialize has run.
     ''' </summary>
-    Private ReadOnly Property __host2() As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Host
+    Private ReadOnly Property IEntityImplementation_Host() As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Host
         Get
             Return Me.__host
         End Get
@@ -1021,7 +1021,7 @@ Public Class Mitarbeiter
     ''' Stores the host that receives all change notifications. Until this runs, every host call in
     ''' this class is skipped, not queued, so changes made earlier are never reported to it.
     ''' </summary>
-    Private Sub __initialize2(ByVal host As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
+    Private Sub IEntityImplementation_Initialize(ByVal host As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
         Me.__host = host
     End Sub
 
