@@ -191,7 +191,7 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
             Dim owner = DirectCast(CObj(entity), EntityObject(Of TEntity, TDetails))
             owner.SetDetails(DirectCast(CObj(details), TDetails))
             details._entity = entity
-            details._entitySet = DirectCast(owner.PendingEntitySet, EntitySet(Of TEntity))
+            details._entitySet = owner.PendingEntitySet
             Dim implementation = EntityTypeEntry.TakePendingImplementation()
             If implementation Is Nothing Then
                 details._state = EntityState.Added
@@ -746,8 +746,7 @@ Namespace Microsoft.LightSwitch.Details.Framework
             End Sub
 
             Friend Overrides Function CreateItem(d As TDetails) As DetailsItem
-                Dim dataService = DirectCast(CObj(d), DataServiceDetails(Of TDataService, TDetails)).DataService
-                Return New DataServiceEntitySetProperty(Of TDataService, TDetails, TEntity)(New EntitySet(Of TEntity)(dataService, Name))
+                Return New DataServiceEntitySetProperty(Of TDataService, TDetails, TEntity)(New EntitySet(Of TEntity)(DirectCast(CObj(d), DataServiceDetails(Of TDataService, TDetails)).DataService, Name))
             End Function
 
             Private ReadOnly Property IEntitySetEntry_Name As String Implements IEntitySetEntry.Name

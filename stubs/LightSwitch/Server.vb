@@ -171,8 +171,7 @@ Namespace Microsoft.LightSwitch.ServerGenerated.Implementation
         End Function
 
         Private Function Save(changes As IList(Of EntityChange)) As IList(Of IEntityImplementation)
-            Dim dataService = CreateDataService()
-            Dim internal = DirectCast(dataService, IDataServiceInternal)
+            Dim internal = DirectCast(CreateDataService(), IDataServiceInternal)
             Dim serverImplementations As New Dictionary(Of IEntityImplementation, IEntityImplementation)
             For Each change In changes
                 Dim entitySet = internal.GetEntitySet(change.EntitySetName)
