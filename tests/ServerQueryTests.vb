@@ -179,23 +179,23 @@ Public Class ServerQueryTests
         Assert.Equal(32, setProperties.Count)
         For Each setProperty In setProperties
             Dim entityType = setProperty.PropertyType.GetGenericArguments()(0)
-            Dim value = entityType.GetProperties().First(Function(p) p.CanWrite AndAlso (p.PropertyType Is GetType(String) OrElse p.PropertyType Is GetType(Byte())))
-            Dim values As Object() = If(value.PropertyType Is GetType(String), New Object() {"neu", "geändert"}, New Object() {New Byte() {1}, New Byte() {2}})
+            Dim writableProperty = entityType.GetProperties().First(Function(p) p.CanWrite AndAlso (p.PropertyType Is GetType(String) OrElse p.PropertyType Is GetType(Byte())))
+            Dim values As Object() = If(writableProperty.PropertyType Is GetType(String), New Object() {"neu", "geändert"}, New Object() {New Byte() {1}, New Byte() {2}})
             Dim data = New DataWorkspace().ApplicationData
             Dim entity = Activator.CreateInstance(entityType, setProperty.GetValue(data))
-            value.SetValue(entity, values(0))
+            writableProperty.SetValue(entity, values(0))
             data.SaveChanges()
             Dim id As Integer = entity.Id
 
             data = New DataWorkspace().ApplicationData
             Dim stored = CallByName(data, setProperty.Name & "_Single", CallType.Method, id)
-            Assert.Equal(values(0), value.GetValue(stored))
-            value.SetValue(stored, values(1))
+            Assert.Equal(values(0), writableProperty.GetValue(stored))
+            writableProperty.SetValue(stored, values(1))
             data.SaveChanges()
 
             data = New DataWorkspace().ApplicationData
             stored = CallByName(data, setProperty.Name & "_Single", CallType.Method, id)
-            Assert.Equal(values(1), value.GetValue(stored))
+            Assert.Equal(values(1), writableProperty.GetValue(stored))
             stored.Delete()
             data.SaveChanges()
 
