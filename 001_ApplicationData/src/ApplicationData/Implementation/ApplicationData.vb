@@ -324,10 +324,10 @@ Namespace ApplicationData.Implementation
 
         #End Region
 
-        Private Host_ As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost
+        Private __host As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost
         Private ReadOnly Property Host() As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Host
             Get
-                Return Host_
+                Return __host
             End Get
         End Property
 
@@ -335,8 +335,8 @@ Namespace ApplicationData.Implementation
         ''' The host is stored without any check. A second call replaces the first host, and passing
         ''' Nothing stops forwarding again.
         ''' </summary>
-        Private Sub Initialize(host1 As Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
-            Host_ = host1
+        Private Sub Initialize(host As Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
+            __host = host
         End Sub
 
         ''' <summary>
@@ -637,7 +637,7 @@ Namespace ApplicationData.Implementation
                 ' The reference assignment does not go through ReportPropertyChanged, so
                 ' OnPropertyChanged never forwards it. This line is what tells the host about the
                 ' new parent.
-                If Host_ IsNot Nothing Then Host_.RaisePropertyChanged("MWSTDetailCollection")
+                If __host IsNot Nothing Then __host.RaisePropertyChanged("MWSTDetailCollection")
             End Set
         End Property
 
@@ -648,21 +648,21 @@ Namespace ApplicationData.Implementation
         ''' forwarded "MWST_MWSTDetail". LightSwitch is told about both.
         ''' </summary>
         Private Sub OnMWST_MWSTDetailChanged()
-            If Host_ IsNot Nothing Then Host_.RaisePropertyChanged("MWSTDetailCollection")
+            If __host IsNot Nothing Then __host.RaisePropertyChanged("MWSTDetailCollection")
         End Sub
 
-        Private Host_ As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost
+        Private __host As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost
         Private ReadOnly Property Host() As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Host
             Get
-                Return Host_
+                Return __host
             End Get
         End Property
 
         ''' <summary>
         ''' Same as in MWST: the last host passed in receives all later notifications.
         ''' </summary>
-        Private Sub Initialize(host1 As Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
-            Host_ = host1
+        Private Sub Initialize(host As Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
+            __host = host
         End Sub
 
         Protected Overrides Sub OnPropertyChanged(propertyName As string)
@@ -875,7 +875,7 @@ Namespace ApplicationData.Implementation
                 Me.ModusTarif = CType(value, ModusTarif)
                 ' As with MWSTDetail, the reference change bypasses OnPropertyChanged, so the host
                 ' is told here explicitly.
-                If Host_ IsNot Nothing Then Host_.RaisePropertyChanged("ModusTarif")
+                If __host IsNot Nothing Then __host.RaisePropertyChanged("ModusTarif")
             End Set
         End Property
 
@@ -886,21 +886,21 @@ Namespace ApplicationData.Implementation
         ''' does nothing until Initialize has set a host.
         ''' </summary>
         Private Sub OnModusTarifChild_ModusTarifChanged()
-            If Host_ IsNot Nothing Then Host_.RaisePropertyChanged("ModusTarif")
+            If __host IsNot Nothing Then __host.RaisePropertyChanged("ModusTarif")
         End Sub
 
-        Private Host_ As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost
+        Private __host As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost
         Private ReadOnly Property Host() As Global.Microsoft.LightSwitch.Internal.IEntityImplementationHost Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Host
             Get
-                Return Host_
+                Return __host
             End Get
         End Property
 
         ''' <summary>
         ''' Same as in MWST: the last host passed in receives all later notifications.
         ''' </summary>
-        Private Sub Initialize(host1 As Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
-            Host_ = host1
+        Private Sub Initialize(host As Microsoft.LightSwitch.Internal.IEntityImplementationHost) Implements Global.Microsoft.LightSwitch.Internal.IEntityImplementation.Initialize
+            __host = host
         End Sub
 
         Protected Overrides Sub OnPropertyChanged(propertyName As string)
