@@ -986,12 +986,12 @@ Public NotInheritable Class Labor
                 ByVal details As DetailsClass, _
                 ByVal value As LightSwitchApplication.MWST)
                 ' The lambda is the only place that writes the link onto the implementation
-                ' object. The framework supplies d and e, so the write happens when the
+                ' object. The framework supplies i and ev, so the write happens when the
                 ' framework calls it, not when this line runs.
                 details.SetImplementationValue(Of LightSwitchApplication.MWST, LightSwitchApplication.MWST.DetailsClass)( _
                     LightSwitchApplication.Labor.DetailsClass.PropertySetProperties.MWST, _
                     details._MWST, _
-                    Sub(d, e) d.MWST = e, value)
+                    Sub(i, ev) i.MWST = ev, value)
             End Sub
 
             ''' <summary>
@@ -1052,7 +1052,7 @@ Public NotInheritable Class Labor
                 details.SetImplementationValue(Of LightSwitchApplication.Subtotal, LightSwitchApplication.Subtotal.DetailsClass)( _
                     LightSwitchApplication.Labor.DetailsClass.PropertySetProperties.Subtotal, _
                     details._Subtotal, _
-                    Sub(d, e) d.Subtotal = e, value)
+                    Sub(i, ev) i.Subtotal = ev, value)
             End Sub
 
             Private Shared Sub _Subtotal_Refresh( _
