@@ -1310,7 +1310,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetId As Integer Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Id
+    Private Property IImplementation_Id As Integer Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Id
         Get
             Return Me.Id
         End Get
@@ -1319,7 +1319,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRowVersion As Byte() Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.RowVersion
+    Private Property IImplementation_RowVersion As Byte() Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.RowVersion
         Get
             Return Me.RowVersion
         End Get
@@ -1328,7 +1328,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetPat_id As Integer Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Pat_id
+    Private Property IImplementation_Pat_id As Integer Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Pat_id
         Get
             Return Me.Pat_id
         End Get
@@ -1337,7 +1337,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetAnrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Anrede
+    Private Property IImplementation_Anrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Anrede
         Get
             Return Me.Anrede
         End Get
@@ -1346,7 +1346,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetTitel As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Titel
+    Private Property IImplementation_Titel As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Titel
         Get
             Return Me.Titel
         End Get
@@ -1355,7 +1355,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetBriefanrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Briefanrede
+    Private Property IImplementation_Briefanrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Briefanrede
         Get
             Return Me.Briefanrede
         End Get
@@ -1364,7 +1364,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetNachname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Nachname
+    Private Property IImplementation_Nachname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Nachname
         Get
             Return Me.Nachname
         End Get
@@ -1373,7 +1373,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetVorname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Vorname
+    Private Property IImplementation_Vorname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Vorname
         Get
             Return Me.Vorname
         End Get
@@ -1382,7 +1382,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetAdresse As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Adresse
+    Private Property IImplementation_Adresse As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Adresse
         Get
             Return Me.Adresse
         End Get
@@ -1391,7 +1391,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetAdresse1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Adresse1
+    Private Property IImplementation_Adresse1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Adresse1
         Get
             Return Me.Adresse1
         End Get
@@ -1400,7 +1400,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetTel_Privat As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Tel_Privat
+    Private Property IImplementation_Tel_Privat As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Tel_Privat
         Get
             Return Me.Tel_Privat
         End Get
@@ -1409,7 +1409,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetTel_Geschäft As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Tel_Geschäft
+    Private Property IImplementation_Tel_Geschäft As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Tel_Geschäft
         Get
             Return Me.Tel_Geschäft
         End Get
@@ -1418,7 +1418,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFax As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Fax
+    Private Property IImplementation_Fax As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Fax
         Get
             Return Me.Fax
         End Get
@@ -1427,7 +1427,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetHandy As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Handy
+    Private Property IImplementation_Handy As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Handy
         Get
             Return Me.Handy
         End Get
@@ -1436,7 +1436,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetEmail As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Email
+    Private Property IImplementation_Email As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Email
         Get
             Return Me.Email
         End Get
@@ -1445,7 +1445,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetGeb_Datum As Global.System.Nullable(Of Date) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Geb_Datum
+    Private Property IImplementation_Geb_Datum As Global.System.Nullable(Of Date) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Geb_Datum
         Get
             Return Me.Geb_Datum
         End Get
@@ -1454,7 +1454,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetBeruf As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Beruf
+    Private Property IImplementation_Beruf As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Beruf
         Get
             Return Me.Beruf
         End Get
@@ -1463,7 +1463,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetSoz_Vers_Nr As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Soz_Vers_Nr
+    Private Property IImplementation_Soz_Vers_Nr As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Soz_Vers_Nr
         Get
             Return Me.Soz_Vers_Nr
         End Get
@@ -1472,7 +1472,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetDiangnose1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diangnose1
+    Private Property IImplementation_Diangnose1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diangnose1
         Get
             Return Me.Diangnose1
         End Get
@@ -1481,7 +1481,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetDiagnose2 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diagnose2
+    Private Property IImplementation_Diagnose2 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diagnose2
         Get
             Return Me.Diagnose2
         End Get
@@ -1490,7 +1490,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetDiagnose3 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diagnose3
+    Private Property IImplementation_Diagnose3 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diagnose3
         Get
             Return Me.Diagnose3
         End Get
@@ -1499,7 +1499,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetDiagnose4 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diagnose4
+    Private Property IImplementation_Diagnose4 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Diagnose4
         Get
             Return Me.Diagnose4
         End Get
@@ -1508,7 +1508,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetExitus As Global.System.Nullable(Of Boolean) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Exitus
+    Private Property IImplementation_Exitus As Global.System.Nullable(Of Boolean) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Exitus
         Get
             Return Me.Exitus
         End Get
@@ -1517,7 +1517,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetEltern_Adresse_Verwenden As Global.System.Nullable(Of Boolean) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Eltern_Adresse_Verwenden
+    Private Property IImplementation_Eltern_Adresse_Verwenden As Global.System.Nullable(Of Boolean) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Eltern_Adresse_Verwenden
         Get
             Return Me.Eltern_Adresse_Verwenden
         End Get
@@ -1526,7 +1526,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteAnrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Anrede
+    Private Property IImplementation_e_Anrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Anrede
         Get
             Return Me.e_Anrede
         End Get
@@ -1535,7 +1535,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteTitel As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Titel
+    Private Property IImplementation_e_Titel As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Titel
         Get
             Return Me.e_Titel
         End Get
@@ -1544,7 +1544,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteBriefanrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Briefanrede
+    Private Property IImplementation_e_Briefanrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Briefanrede
         Get
             Return Me.e_Briefanrede
         End Get
@@ -1553,7 +1553,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteVorname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Vorname
+    Private Property IImplementation_e_Vorname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Vorname
         Get
             Return Me.e_Vorname
         End Get
@@ -1562,7 +1562,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteName As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Name
+    Private Property IImplementation_e_Name As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Name
         Get
             Return Me.e_Name
         End Get
@@ -1571,7 +1571,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteAdresse As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Adresse
+    Private Property IImplementation_e_Adresse As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Adresse
         Get
             Return Me.e_Adresse
         End Get
@@ -1580,7 +1580,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteAdresse1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Adresse1
+    Private Property IImplementation_e_Adresse1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Adresse1
         Get
             Return Me.e_Adresse1
         End Get
@@ -1589,7 +1589,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteTel_Privat As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Tel_Privat
+    Private Property IImplementation_e_Tel_Privat As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Tel_Privat
         Get
             Return Me.e_Tel_Privat
         End Get
@@ -1598,7 +1598,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteTel_Ges As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Tel_Ges
+    Private Property IImplementation_e_Tel_Ges As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Tel_Ges
         Get
             Return Me.e_Tel_Ges
         End Get
@@ -1607,7 +1607,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteFax As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Fax
+    Private Property IImplementation_e_Fax As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Fax
         Get
             Return Me.e_Fax
         End Get
@@ -1616,7 +1616,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteHandy As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Handy
+    Private Property IImplementation_e_Handy As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Handy
         Get
             Return Me.e_Handy
         End Get
@@ -1625,7 +1625,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteEmail As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Email
+    Private Property IImplementation_e_Email As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Email
         Get
             Return Me.e_Email
         End Get
@@ -1634,7 +1634,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRecall_Datum As Global.System.Nullable(Of Date) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Datum
+    Private Property IImplementation_Recall_Datum As Global.System.Nullable(Of Date) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Datum
         Get
             Return Me.Recall_Datum
         End Get
@@ -1643,7 +1643,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRecall_Zeit As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Zeit
+    Private Property IImplementation_Recall_Zeit As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Zeit
         Get
             Return Me.Recall_Zeit
         End Get
@@ -1652,7 +1652,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRecall_Typ As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Typ
+    Private Property IImplementation_Recall_Typ As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Typ
         Get
             Return Me.Recall_Typ
         End Get
@@ -1661,7 +1661,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRecall_Periode_in_Tagen As Global.System.Nullable(Of Integer) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Periode_in_Tagen
+    Private Property IImplementation_Recall_Periode_in_Tagen As Global.System.Nullable(Of Integer) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_Periode_in_Tagen
         Get
             Return Me.Recall_Periode_in_Tagen
         End Get
@@ -1670,7 +1670,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRecall_wie_oft As Global.System.Nullable(Of Integer) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_wie_oft
+    Private Property IImplementation_Recall_wie_oft As Global.System.Nullable(Of Integer) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_wie_oft
         Get
             Return Me.Recall_wie_oft
         End Get
@@ -1679,7 +1679,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRecall_letzter_Termin As Global.System.Nullable(Of Date) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_letzter_Termin
+    Private Property IImplementation_Recall_letzter_Termin As Global.System.Nullable(Of Date) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_letzter_Termin
         Get
             Return Me.Recall_letzter_Termin
         End Get
@@ -1688,7 +1688,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetRecall_wie As Global.System.Nullable(Of Integer) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_wie
+    Private Property IImplementation_Recall_wie As Global.System.Nullable(Of Integer) Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Recall_wie
         Get
             Return Me.Recall_wie
         End Get
@@ -1697,7 +1697,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagAnrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Anrede
+    Private Property IImplementation_ag_Anrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Anrede
         Get
             Return Me.ag_Anrede
         End Get
@@ -1706,7 +1706,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagTitel As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Titel
+    Private Property IImplementation_ag_Titel As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Titel
         Get
             Return Me.ag_Titel
         End Get
@@ -1715,7 +1715,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagBriefanrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Briefanrede
+    Private Property IImplementation_ag_Briefanrede As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Briefanrede
         Get
             Return Me.ag_Briefanrede
         End Get
@@ -1724,7 +1724,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagName As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Name
+    Private Property IImplementation_ag_Name As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Name
         Get
             Return Me.ag_Name
         End Get
@@ -1733,7 +1733,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagVorname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_vorname
+    Private Property IImplementation_ag_vorname As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_vorname
         Get
             Return Me.ag_vorname
         End Get
@@ -1742,7 +1742,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagAdresse As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Adresse
+    Private Property IImplementation_ag_Adresse As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Adresse
         Get
             Return Me.ag_Adresse
         End Get
@@ -1751,7 +1751,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagAdresse1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Adresse1
+    Private Property IImplementation_ag_Adresse1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Adresse1
         Get
             Return Me.ag_Adresse1
         End Get
@@ -1760,7 +1760,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagTel1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Tel1
+    Private Property IImplementation_ag_Tel1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Tel1
         Get
             Return Me.ag_Tel1
         End Get
@@ -1769,7 +1769,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagTel2 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Tel2
+    Private Property IImplementation_ag_Tel2 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Tel2
         Get
             Return Me.ag_Tel2
         End Get
@@ -1778,7 +1778,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagFax As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Fax
+    Private Property IImplementation_ag_Fax As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Fax
         Get
             Return Me.ag_Fax
         End Get
@@ -1787,7 +1787,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagHandy As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Handy
+    Private Property IImplementation_ag_Handy As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Handy
         Get
             Return Me.ag_Handy
         End Get
@@ -1796,7 +1796,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagEmail As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Email
+    Private Property IImplementation_ag_Email As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Email
         Get
             Return Me.ag_Email
         End Get
@@ -1805,7 +1805,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei1
+    Private Property IImplementation_Frei1 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei1
         Get
             Return Me.Frei1
         End Get
@@ -1814,7 +1814,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei2 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei2
+    Private Property IImplementation_Frei2 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei2
         Get
             Return Me.Frei2
         End Get
@@ -1823,7 +1823,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei3 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei3
+    Private Property IImplementation_Frei3 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei3
         Get
             Return Me.Frei3
         End Get
@@ -1832,7 +1832,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei4 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei4
+    Private Property IImplementation_Frei4 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei4
         Get
             Return Me.Frei4
         End Get
@@ -1841,7 +1841,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei5 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei5
+    Private Property IImplementation_Frei5 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei5
         Get
             Return Me.Frei5
         End Get
@@ -1850,7 +1850,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei6 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei6
+    Private Property IImplementation_Frei6 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei6
         Get
             Return Me.Frei6
         End Get
@@ -1859,7 +1859,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei7 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei7
+    Private Property IImplementation_Frei7 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei7
         Get
             Return Me.Frei7
         End Get
@@ -1868,7 +1868,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei8 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei8
+    Private Property IImplementation_Frei8 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei8
         Get
             Return Me.Frei8
         End Get
@@ -1877,7 +1877,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei9 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei9
+    Private Property IImplementation_Frei9 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei9
         Get
             Return Me.Frei9
         End Get
@@ -1886,7 +1886,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei10 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei10
+    Private Property IImplementation_Frei10 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei10
         Get
             Return Me.Frei10
         End Get
@@ -1895,7 +1895,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei11 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei11
+    Private Property IImplementation_Frei11 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei11
         Get
             Return Me.Frei11
         End Get
@@ -1904,7 +1904,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetFrei12 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei12
+    Private Property IImplementation_Frei12 As String Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Frei12
         Get
             Return Me.Frei12
         End Get
@@ -1913,7 +1913,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetPlzOrt As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.PlzOrt
+    Private Property IImplementation_PlzOrt As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.PlzOrt
         Get
             Return Me.PlzOrt
         End Get
@@ -1925,7 +1925,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteplzOrt As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_plzOrt
+    Private Property IImplementation_e_plzOrt As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_plzOrt
         Get
             Return Me.e_plzOrt
         End Get
@@ -1937,7 +1937,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetAg_PlzOrt As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Ag_PlzOrt
+    Private Property IImplementation_Ag_PlzOrt As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Ag_PlzOrt
         Get
             Return Me.Ag_PlzOrt
         End Get
@@ -1949,7 +1949,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetLand As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Land
+    Private Property IImplementation_Land As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Land
         Get
             Return Me.Land
         End Get
@@ -1961,7 +1961,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GeteLand As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Land
+    Private Property IImplementation_e_Land As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.e_Land
         Get
             Return Me.e_Land
         End Get
@@ -1973,7 +1973,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetagLand As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Land
+    Private Property IImplementation_ag_Land As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ag_Land
         Get
             Return Me.ag_Land
         End Get
@@ -1985,7 +1985,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private Property GetNumbers As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Numbers
+    Private Property IImplementation_Numbers As Global.Microsoft.LightSwitch.Internal.IEntityImplementation Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.Numbers
         Get
             Return Me.Numbers
         End Get
@@ -1997,7 +1997,7 @@ Public Class Patient
         End Set
     End Property
     
-    Private ReadOnly Property GetReOffKopfCollection As Global.System.Collections.IEnumerable Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ReOffKopfCollection
+    Private ReadOnly Property IImplementation_ReOffKopfCollection As Global.System.Collections.IEnumerable Implements Global.LightSwitchApplication.Patient.DetailsClass.IImplementation.ReOffKopfCollection
         Get
             Return Me.ReOffKopfCollection
         End Get
