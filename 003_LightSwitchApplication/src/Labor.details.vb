@@ -584,8 +584,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Id_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, Integer).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Id, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Id, sf)
             End Sub
 
             ''' <summary>
@@ -638,8 +638,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _RowVersion_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, Byte()).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._RowVersion, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._RowVersion, sf)
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly( _
@@ -672,8 +672,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Erfassungscode_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, String).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Erfassungscode, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Erfassungscode, sf)
             End Sub
 
             Private Shared Function _Erfassungscode_ComputeIsReadOnly( _
@@ -706,8 +706,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Laborcode_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, String).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Laborcode, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Laborcode, sf)
             End Sub
 
             Private Shared Function _Laborcode_ComputeIsReadOnly( _
@@ -740,8 +740,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Leistung_D_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, String).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Leistung_D, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Leistung_D, sf)
             End Sub
 
             Private Shared Function _Leistung_D_ComputeIsReadOnly( _
@@ -774,8 +774,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Leistung_F_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, String).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Leistung_F, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Leistung_F, sf)
             End Sub
 
             Private Shared Function _Leistung_F_ComputeIsReadOnly( _
@@ -808,8 +808,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Leistung_I_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, String).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Leistung_I, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Leistung_I, sf)
             End Sub
 
             Private Shared Function _Leistung_I_ComputeIsReadOnly( _
@@ -842,8 +842,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Leistung_E_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, String).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Leistung_E, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Leistung_E, sf)
             End Sub
 
             Private Shared Function _Leistung_E_ComputeIsReadOnly( _
@@ -876,8 +876,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Tp_Position_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, String).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Tp_Position, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Tp_Position, sf)
             End Sub
 
             Private Shared Function _Tp_Position_ComputeIsReadOnly( _
@@ -910,8 +910,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Tp_Fr_Proz_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityStorageProperty(Of Labor, DetailsClass, Decimal).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Tp_Fr_Proz, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Tp_Fr_Proz, sf)
             End Sub
 
             Private Shared Function _Tp_Fr_Proz_ComputeIsReadOnly( _
@@ -944,8 +944,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _MWST_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityReferenceProperty(Of Labor, DetailsClass, LightSwitchApplication.MWST).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._MWST, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._MWST, sf)
             End Sub
 
             Private Shared Function _MWST_ComputeIsReadOnly( _
@@ -1011,8 +1011,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _Subtotal_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityReferenceProperty(Of Labor, DetailsClass, LightSwitchApplication.Subtotal).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._Subtotal, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._Subtotal, sf)
             End Sub
 
             Private Shared Function _Subtotal_ComputeIsReadOnly( _
@@ -1068,8 +1068,8 @@ Public NotInheritable Class Labor
             Private Shared Sub _LaborChildSetItem_Stub( _
                 ByVal callback As DetailsCallback(Of DetailsClass, EntityCollectionProperty(Of Labor, DetailsClass, LightSwitchApplication.LaborChildSetItem).Data), _
                 ByVal details As DetailsClass, _
-                ByVal stubFunction As Object)
-                callback(details, details._LaborChildSetItem, stubFunction)
+                ByVal sf As Object)
+                callback(details, details._LaborChildSetItem, sf)
             End Sub
 
             ''' <summary>

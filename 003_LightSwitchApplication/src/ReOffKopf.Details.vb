@@ -6,11 +6,11 @@ Partial Public NotInheritable Class ReOffKopf
 
         Partial Friend Class PropertySetProperties
 
-            Private Shared Sub _Id_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sender As Object)
+            Private Shared Sub _Id_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sf As Object)
                 ' Each stub hands the callback the backing field of its own property. Passing
                 ' another property's field here would make reads and writes of Id go to the wrong
                 ' value.
-                _callback(Details, Details._Id, sender)
+                _callback(Details, Details._Id, sf)
             End Sub
 
             Private Shared Function _Id_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -44,8 +44,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Id_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _RowVersion_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, System.Byte()).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._RowVersion, sender)
+            Private Shared Sub _RowVersion_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, System.Byte()).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._RowVersion, sf)
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -71,8 +71,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _RowVersion_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _RG_ID_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Global.System.Nullable(Of Integer)).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._RG_ID, sender)
+            Private Shared Sub _RG_ID_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Global.System.Nullable(Of Integer)).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._RG_ID, sf)
             End Sub
 
             Private Shared Function _RG_ID_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -96,8 +96,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _RG_ID_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _RechOff_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._RechOff, sender)
+            Private Shared Sub _RechOff_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._RechOff, sf)
             End Sub
 
             Private Shared Function _RechOff_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -121,8 +121,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _RechOff_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Rechnung_An_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Rechnung_An, sender)
+            Private Shared Sub _Rechnung_An_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Rechnung_An, sf)
             End Sub
 
             Private Shared Function _Rechnung_An_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -146,8 +146,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Rechnung_An_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Behandlung_von_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Date).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Behandlung_von, sender)
+            Private Shared Sub _Behandlung_von_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Date).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Behandlung_von, sf)
             End Sub
 
             Private Shared Function _Behandlung_von_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -179,8 +179,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Behandlung_von_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Behandlung_bis_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Date).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Behandlung_bis, sender)
+            Private Shared Sub _Behandlung_bis_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Date).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Behandlung_bis, sf)
             End Sub
 
             Private Shared Function _Behandlung_bis_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -207,8 +207,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Behandlung_bis_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Rechnung_abgeschlossen_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Global.System.Nullable(Of Boolean)).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Rechnung_abgeschlossen, sender)
+            Private Shared Sub _Rechnung_abgeschlossen_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Global.System.Nullable(Of Boolean)).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Rechnung_abgeschlossen, sf)
             End Sub
 
             Private Shared Function _Rechnung_abgeschlossen_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -233,8 +233,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Rechnung_abgeschlossen_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Vers_Nummer_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Vers_Nummer, sender)
+            Private Shared Sub _Vers_Nummer_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Vers_Nummer, sf)
             End Sub
 
             Private Shared Function _Vers_Nummer_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -258,8 +258,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Vers_Nummer_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Unfalldatum_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Global.System.Nullable(Of Date)).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Unfalldatum, sender)
+            Private Shared Sub _Unfalldatum_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Global.System.Nullable(Of Date)).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Unfalldatum, sf)
             End Sub
 
             Private Shared Function _Unfalldatum_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -286,8 +286,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Unfalldatum_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Tp_Wert_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Decimal?).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Tp_Wert, sender)
+            Private Shared Sub _Tp_Wert_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Decimal?).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Tp_Wert, sf)
             End Sub
 
             Private Shared Function _Tp_Wert_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -312,8 +312,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Tp_Wert_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _Anzahlung_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Decimal?).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Anzahlung, sender)
+            Private Shared Sub _Anzahlung_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, Decimal?).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Anzahlung, sf)
             End Sub
 
             Private Shared Function _Anzahlung_ComputeIsReadOnly(entity As ReOffKopf) As Boolean
@@ -340,11 +340,11 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Anzahlung_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _ReAnrede_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
+            Private Shared Sub _ReAnrede_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
                 ' Computed properties have a stub, a validator and a compute function but no
                 ' get/set pair. ReAnrede therefore cannot be assigned; its value comes only from
                 ' ReAnrede_Compute.
-                _callback(Details, Details._ReAnrede, sender)
+                _callback(Details, Details._ReAnrede, sf)
             End Sub
 
             Private Shared Sub _ReAnrede_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -358,8 +358,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _ReOffName_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._ReOffName, sender)
+            Private Shared Sub _ReOffName_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._ReOffName, sf)
             End Sub
 
             Private Shared Sub _ReOffName_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -374,8 +374,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _PatName_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._PatName, sender)
+            Private Shared Sub _PatName_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._PatName, sf)
             End Sub
 
             Private Shared Sub _PatName_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -390,8 +390,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _ReAdresse_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._ReAdresse, sender)
+            Private Shared Sub _ReAdresse_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._ReAdresse, sf)
             End Sub
 
             Private Shared Sub _ReAdresse_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -407,8 +407,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _ReAdresse1_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._ReAdresse1, sender)
+            Private Shared Sub _ReAdresse1_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._ReAdresse1, sf)
             End Sub
 
             Private Shared Sub _ReAdresse1_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -420,8 +420,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _RePlzOrt_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._RePlzOrt, sender)
+            Private Shared Sub _RePlzOrt_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._RePlzOrt, sf)
             End Sub
 
             Private Shared Sub _RePlzOrt_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -433,8 +433,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _PatAdresse_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._PatAdresse, sender)
+            Private Shared Sub _PatAdresse_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._PatAdresse, sf)
             End Sub
 
             Private Shared Sub _PatAdresse_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -450,8 +450,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _PatAdresse1_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._PatAdresse1, sender)
+            Private Shared Sub _PatAdresse1_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._PatAdresse1, sf)
             End Sub
 
             Private Shared Sub _PatAdresse1_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -463,8 +463,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _PatPlzOrt_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._PatPlzOrt, sender)
+            Private Shared Sub _PatPlzOrt_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._PatPlzOrt, sf)
             End Sub
 
             Private Shared Sub _PatPlzOrt_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -476,8 +476,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _Laufzeit_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Laufzeit, sender)
+            Private Shared Sub _Laufzeit_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, Integer).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Laufzeit, sf)
             End Sub
 
             Private Shared Sub _Laufzeit_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -491,8 +491,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _GesamtTotal_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, Decimal).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._GesamtTotal, sender)
+            Private Shared Sub _GesamtTotal_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, Decimal).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._GesamtTotal, sf)
             End Sub
 
             Private Shared Sub _GesamtTotal_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -506,8 +506,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _PatRecall_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, Date).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._PatRecall, sender)
+            Private Shared Sub _PatRecall_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, Date).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._PatRecall, sf)
             End Sub
 
             Private Shared Sub _PatRecall_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -522,8 +522,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _Abgelaufen_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Abgelaufen, sender)
+            Private Shared Sub _Abgelaufen_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Abgelaufen, sf)
             End Sub
 
             Private Shared Sub _Abgelaufen_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -541,8 +541,8 @@ Partial Public NotInheritable Class ReOffKopf
             ''' Typ is a stored property placed among the computed ones, so it has the full set of
             ''' read-only, get, set and change members that the computed properties lack.
             ''' </summary>
-            Private Shared Sub _Typ_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._Typ, sender)
+            Private Shared Sub _Typ_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._Typ, sf)
             End Sub
 
             ''' <summary>
@@ -570,8 +570,8 @@ Partial Public NotInheritable Class ReOffKopf
             Private Shared Sub _Typ_OnValueChanged(entity As ReOffKopf)
             End Sub
 
-            Private Shared Sub _SubtotBez1_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._SubtotBez1, sender)
+            Private Shared Sub _SubtotBez1_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._SubtotBez1, sf)
             End Sub
 
             Private Shared Sub _SubtotBez1_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -585,8 +585,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _SubtotBez2_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._SubtotBez2, sender)
+            Private Shared Sub _SubtotBez2_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._SubtotBez2, sf)
             End Sub
 
             Private Shared Sub _SubtotBez2_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -598,8 +598,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _SubtotBez3_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._SubtotBez3, sender)
+            Private Shared Sub _SubtotBez3_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._SubtotBez3, sf)
             End Sub
 
             Private Shared Sub _SubtotBez3_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -611,8 +611,8 @@ Partial Public NotInheritable Class ReOffKopf
                 Return result
             End Function
 
-            Private Shared Sub _SubtotBez4_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sender As Object)
-                _callback(Details, Details._SubtotBez4, sender)
+            Private Shared Sub _SubtotBez4_Stub(_callback As Global.Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ReOffKopf.DetailsClass, Global.Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ReOffKopf, DetailsClass, String).Data), Details As ReOffKopf.DetailsClass, sf As Object)
+                _callback(Details, Details._SubtotBez4, sf)
             End Sub
 
             Private Shared Sub _SubtotBez4_Validate(entity As ReOffKopf, results As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)

@@ -521,11 +521,11 @@ Public NotInheritable Class ZipCode
 
             #Region "Plz_Ort"
 
-            Private Shared Sub _Plz_Ort_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ZipCode, ZipCode.DetailsClass, String).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
+            Private Shared Sub _Plz_Ort_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityComputedProperty(Of ZipCode, ZipCode.DetailsClass, String).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
                 ' Hands the callback this instance's own storage field for Plz_Ort; each stub
                 ' must pass the field that matches its own entry, or one property's data would
                 ' go into another's storage.
-                In_Callback.Invoke(In_Details, In_Details._Plz_Ort, In_SideEffects)
+                In_Callback.Invoke(In_Details, In_Details._Plz_Ort, sf)
             End Sub
 
             Private Shared Sub _Plz_Ort_Validate(ByVal In_Entity As ZipCode, ByVal In_Results As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -546,8 +546,8 @@ Public NotInheritable Class ZipCode
 
             #Region "Id"
 
-            Private Shared Sub _Id_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, Integer).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._Id, In_SideEffects)
+            Private Shared Sub _Id_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, Integer).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._Id, sf)
             End Sub
 
             Private Shared Function _Id_ComputeIsReadOnly(ByVal In_Entity As ZipCode) As Boolean
@@ -582,8 +582,8 @@ Public NotInheritable Class ZipCode
 
             #Region "RowVersion"
 
-            Private Shared Sub _RowVersion_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, Byte()).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._RowVersion, In_SideEffects)
+            Private Shared Sub _RowVersion_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, Byte()).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._RowVersion, sf)
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal In_Entity As ZipCode) As Boolean
@@ -612,8 +612,8 @@ Public NotInheritable Class ZipCode
 
             #Region "Plz"
 
-            Private Shared Sub _Plz_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, String).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._Plz, In_SideEffects)
+            Private Shared Sub _Plz_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, String).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._Plz, sf)
             End Sub
 
             Private Shared Function _Plz_ComputeIsReadOnly(ByVal In_Entity As ZipCode) As Boolean
@@ -646,8 +646,8 @@ Public NotInheritable Class ZipCode
 
             #Region "Ort"
 
-            Private Shared Sub _Ort_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, String).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._Ort, In_SideEffects)
+            Private Shared Sub _Ort_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of ZipCode, ZipCode.DetailsClass, String).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._Ort, sf)
             End Sub
 
             Private Shared Function _Ort_ComputeIsReadOnly(ByVal In_Entity As ZipCode) As Boolean
@@ -679,8 +679,8 @@ Public NotInheritable Class ZipCode
 
             #Region "PlzOrt"
 
-            Private Shared Sub _PlzOrt_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Patient).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._PlzOrt, In_SideEffects)
+            Private Shared Sub _PlzOrt_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Patient).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._PlzOrt, sf)
             End Sub
 
             Private Shared Function _PlzOrt_GetReferencedEntities(ByVal In_Details As ZipCode.DetailsClass) As System.Collections.Generic.IEnumerable(Of Patient)
@@ -699,8 +699,8 @@ Public NotInheritable Class ZipCode
 
             #Region "e_PlzOrt"
 
-            Private Shared Sub _e_PlzOrt_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Patient).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._e_PlzOrt, In_SideEffects)
+            Private Shared Sub _e_PlzOrt_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Patient).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._e_PlzOrt, sf)
             End Sub
 
             Private Shared Function _e_PlzOrt_GetReferencedEntities(ByVal In_Details As ZipCode.DetailsClass) As System.Collections.Generic.IEnumerable(Of Patient)
@@ -717,8 +717,8 @@ Public NotInheritable Class ZipCode
 
             #Region "Ag_PlzOrt"
 
-            Private Shared Sub _Ag_PlzOrt_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Patient).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._Ag_PlzOrt, In_SideEffects)
+            Private Shared Sub _Ag_PlzOrt_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Patient).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._Ag_PlzOrt, sf)
             End Sub
 
             Private Shared Function _Ag_PlzOrt_GetReferencedEntities(ByVal In_Details As ZipCode.DetailsClass) As System.Collections.Generic.IEnumerable(Of Patient)
@@ -735,8 +735,8 @@ Public NotInheritable Class ZipCode
 
             #Region "ZipCodeGarant"
 
-            Private Shared Sub _ZipCodeGarant_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Garant).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._ZipCodeGarant, In_SideEffects)
+            Private Shared Sub _ZipCodeGarant_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Garant).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._ZipCodeGarant, sf)
             End Sub
 
             Private Shared Function _ZipCodeGarant_GetReferencedEntities(ByVal In_Details As ZipCode.DetailsClass) As System.Collections.Generic.IEnumerable(Of Garant)
@@ -753,8 +753,8 @@ Public NotInheritable Class ZipCode
 
             #Region "MitarbeiterZipCode"
 
-            Private Shared Sub _MitarbeiterZipCode_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Mitarbeiter).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal In_SideEffects As Object)
-                In_Callback.Invoke(In_Details, In_Details._MitarbeiterZipCode, In_SideEffects)
+            Private Shared Sub _MitarbeiterZipCode_Stub(ByVal In_Callback As Microsoft.LightSwitch.Details.Framework.Base.DetailsCallback(Of ZipCode.DetailsClass, Microsoft.LightSwitch.Details.Framework.EntityCollectionProperty(Of ZipCode, ZipCode.DetailsClass, Mitarbeiter).Data), ByVal In_Details As ZipCode.DetailsClass, ByVal sf As Object)
+                In_Callback.Invoke(In_Details, In_Details._MitarbeiterZipCode, sf)
             End Sub
 
             Private Shared Function _MitarbeiterZipCode_GetReferencedEntities(ByVal In_Details As ZipCode.DetailsClass) As System.Collections.Generic.IEnumerable(Of Mitarbeiter)
