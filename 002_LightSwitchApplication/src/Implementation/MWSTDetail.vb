@@ -283,7 +283,7 @@ Public Class MWSTDetail
                 Me.__MWSTDetailCollection.OnValueSet()
 
                 ' Remove this object from the inverse property
-                CType(oldValue.MWSTDetail, Global.System.Collections.ObjectModel.Collection(Of MWSTDetail)).Remove(Me)
+                oldValue.MWSTDetail.Remove(Me)
             End If
 
             ' The key follows the navigation property only while a host is attached; without one,

@@ -1942,7 +1942,7 @@ Namespace Implementation
                     If (Not (previousValue) Is Nothing) Then
                         ' The field is cleared and the reference told before the old ZipCode drops
                         ' this patient. While Remove runs, this side already reads Nothing.
-                        Me._PlzOrt = CType(CType(Nothing,ZipCode),ZipCode)
+                        Me._PlzOrt = Nothing
                         Me.__PlzOrt.OnValueSet()
                         ' Removal goes through the old ZipCode's PlzOrt collection. The matching
                         ' Add further down uses its __PlzOrt instead.
@@ -2011,7 +2011,7 @@ Namespace Implementation
                 Dim previousValue As ZipCode = Me.e_plzOrt
                 If (previousValue Is value) = False Then
                     If (Not (previousValue) Is Nothing) Then
-                        Me._e_plzOrt = CType(CType(Nothing,ZipCode),ZipCode)
+                        Me._e_plzOrt = Nothing
                         Me.__e_plzOrt.OnValueSet()
                         ' Cleared on this side first, so the old ZipCode's collection drops a
                         ' patient that already reads Nothing here.
@@ -2066,7 +2066,7 @@ Namespace Implementation
                 Dim previousValue As ZipCode = Me.Ag_PlzOrt
                 If (previousValue Is value) = False Then
                     If (Not (previousValue) Is Nothing) Then
-                        Me._Ag_PlzOrt = CType(CType(Nothing,ZipCode),ZipCode)
+                        Me._Ag_PlzOrt = Nothing
                         Me.__Ag_PlzOrt.OnValueSet()
                         previousValue.Ag_PlzOrt.Remove(Me)
                     End If
@@ -2118,7 +2118,7 @@ Namespace Implementation
                 Dim previousValue As Country = Me.Land
                 If (previousValue Is value) = False Then
                     If (Not (previousValue) Is Nothing) Then
-                        Me._Land = CType(CType(Nothing,Country),Country)
+                        Me._Land = Nothing
                         Me.__Land.OnValueSet()
                         previousValue.Land.Remove(Me)
                     End If
@@ -2171,7 +2171,7 @@ Namespace Implementation
                 Dim previousValue As Country = Me.e_Land
                 If (previousValue Is value) = False Then
                     If (Not (previousValue) Is Nothing) Then
-                        Me._e_Land = CType(CType(Nothing,Country),Country)
+                        Me._e_Land = Nothing
                         Me.__e_Land.OnValueSet()
                         previousValue.e_Land.Remove(Me)
                     End If
@@ -2222,7 +2222,7 @@ Namespace Implementation
                 Dim previousValue As Country = Me.ag_Land
                 If (previousValue Is value) = False Then
                     If (Not (previousValue) Is Nothing) Then
-                        Me._ag_Land = CType(CType(Nothing,Country),Country)
+                        Me._ag_Land = Nothing
                         Me.__ag_Land.OnValueSet()
                         previousValue.ag_Land.Remove(Me)
                     End If
@@ -2274,7 +2274,7 @@ Namespace Implementation
                 Dim previousValue As Numbers = Me.Numbers
                 If (previousValue Is value) = False Then
                     If (Not (previousValue) Is Nothing) Then
-                        Me._Numbers = CType(CType(Nothing,Numbers),Numbers)
+                        Me._Numbers = Nothing
                         Me.__Numbers.OnValueSet()
                         ' Cleared here first, then dropped from the old Numbers entity's
                         ' Patientnummer.

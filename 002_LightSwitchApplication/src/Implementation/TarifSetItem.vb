@@ -444,7 +444,7 @@ Namespace Implementation
                     ' old Subtotal's collection drops this record, so the old link is gone on this
                     ' side before the parent side changes.
                     Me._Subtotal = Nothing
-                    CType(Me,TarifSetItem).__Subtotal.OnValueSet()
+                    Me.__Subtotal.OnValueSet()
                     current.TarifSetItem.Remove(Me)
                 End If
                 
@@ -466,7 +466,7 @@ Namespace Implementation
                 ' The new link is stored only after the key is updated. The EntityRef predicate
                 ' compares e.Id with Tarif01_Subtotal, so the two agree once OnValueSet runs.
                 Me._Subtotal = value
-                CType(Me,TarifSetItem).__Subtotal.OnValueSet()
+                Me.__Subtotal.OnValueSet()
                 If (value Is Nothing = false) Then
                     value.__TarifSetItem.Add(Me)
                 End If
@@ -494,7 +494,7 @@ Namespace Implementation
                 ' and Tarif01_MWST.
                 If (current Is Nothing = false) Then
                     Me._MWST = Nothing
-                    CType(Me,TarifSetItem).__MWST.OnValueSet()
+                    Me.__MWST.OnValueSet()
                     current.TarifSetItem.Remove(Me)
                 End If
                 
@@ -509,7 +509,7 @@ Namespace Implementation
                 End If
                 
                 Me._MWST = value
-                CType(Me,TarifSetItem).__MWST.OnValueSet()
+                Me.__MWST.OnValueSet()
                 If (value Is Nothing = false) Then
                     value.__TarifSetItem.Add(Me)
                 End If
