@@ -1119,7 +1119,7 @@ Public Class Patient
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property PlzOrt() As ZipCode
         Get
-            Return CType(CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode", "ZipCode").Value,ZipCode)
+            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode", "ZipCode").Value
         End Get
         Set
             CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode", "ZipCode").Value = value
@@ -1145,7 +1145,7 @@ Public Class Patient
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property e_plzOrt() As ZipCode
         Get
-            Return CType(CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode1", "ZipCode").Value,ZipCode)
+            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode1", "ZipCode").Value
         End Get
         Set
             CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode1", "ZipCode").Value = value
@@ -1171,7 +1171,7 @@ Public Class Patient
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Ag_PlzOrt() As ZipCode
         Get
-            Return CType(CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode2", "ZipCode").Value,ZipCode)
+            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode2", "ZipCode").Value
         End Get
         Set
             CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ZipCode)("LightSwitchApplication.Patient_ZipCode2", "ZipCode").Value = value
@@ -1197,7 +1197,7 @@ Public Class Patient
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Land() As Country
         Get
-            Return CType(CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country", "Country").Value,Country)
+            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country", "Country").Value
         End Get
         Set
             CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country", "Country").Value = value
@@ -1223,7 +1223,7 @@ Public Class Patient
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property e_Land() As Country
         Get
-            Return CType(CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country1", "Country").Value,Country)
+            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country1", "Country").Value
         End Get
         Set
             CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country1", "Country").Value = value
@@ -1249,7 +1249,7 @@ Public Class Patient
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ag_Land() As Country
         Get
-            Return CType(CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country2", "Country").Value,Country)
+            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country2", "Country").Value
         End Get
         Set
             CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Country)("LightSwitchApplication.Patient_Country2", "Country").Value = value
@@ -1275,7 +1275,7 @@ Public Class Patient
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Numbers() As Numbers
         Get
-            Return CType(CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Numbers)("LightSwitchApplication.Patient_Numbers", "Numbers").Value,Numbers)
+            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Numbers)("LightSwitchApplication.Patient_Numbers", "Numbers").Value
         End Get
         Set
             CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of Numbers)("LightSwitchApplication.Patient_Numbers", "Numbers").Value = value
