@@ -249,82 +249,82 @@ Partial Public Class ReOffKopf
     <EditorBrowsableAttribute(EditorBrowsableState.Advanced)>
     Private Sub SubtotBez1_Compute(ByRef result As String)
         ' Set result to the desired field value
-        Dim hugo As String = Nothing
+        Dim bezeichnung As String = Nothing
         ' Takes the label of the first position in collection order whose C2.Id is 1. Later
         ' positions with the same Id are not looked at. Without a match the label is Nothing.
         ' SubtotBez2 to SubtotBez6 follow the same rule for Ids 2 to 6.
         For Each element In ReOffPosCollection
             If element.C2.Id = 1 Then
-                hugo = element.C2.Bezeichnung_D
+                bezeichnung = element.C2.Bezeichnung_D
                 Exit For
             End If
         Next
-        result = hugo
+        result = bezeichnung
     End Sub
 
     <EditorBrowsableAttribute(EditorBrowsableState.Advanced)>
     Private Sub SubtotBez2_Compute(ByRef result As String)
         ' Set result to the desired field value
-        Dim hugo As String = Nothing
+        Dim bezeichnung As String = Nothing
         For Each element In ReOffPosCollection
             If element.C2.Id = 2 Then
-                hugo = element.C2.Bezeichnung_D
+                bezeichnung = element.C2.Bezeichnung_D
                 Exit For
             End If
         Next
-        result = hugo
+        result = bezeichnung
     End Sub
 
     <EditorBrowsableAttribute(EditorBrowsableState.Advanced)>
     Private Sub SubtotBez3_Compute(ByRef result As String)
         ' Set result to the desired field value
-        Dim hugo As String = Nothing
+        Dim bezeichnung As String = Nothing
         For Each element In ReOffPosCollection
             If element.C2.Id = 3 Then
-                hugo = element.C2.Bezeichnung_D
+                bezeichnung = element.C2.Bezeichnung_D
                 Exit For
             End If
         Next
-        result = hugo
+        result = bezeichnung
     End Sub
 
     <EditorBrowsableAttribute(EditorBrowsableState.Advanced)>
     Private Sub SubtotBez4_Compute(ByRef result As String)
         ' Set result to the desired field value
-        Dim hugo As String = Nothing
+        Dim bezeichnung As String = Nothing
         For Each element In ReOffPosCollection
             If element.C2.Id = 4 Then
-                hugo = element.C2.Bezeichnung_D
+                bezeichnung = element.C2.Bezeichnung_D
                 Exit For
             End If
         Next
-        result = hugo
+        result = bezeichnung
     End Sub
 
     <EditorBrowsableAttribute(EditorBrowsableState.Advanced)>
     Private Sub SubtotBez5_Compute(ByRef result As String)
         ' Set result to the desired field value
-        Dim hugo As String = Nothing
+        Dim bezeichnung As String = Nothing
         For Each element In ReOffPosCollection
             If element.C2.Id = 5 Then
-                hugo = element.C2.Bezeichnung_D
+                bezeichnung = element.C2.Bezeichnung_D
                 Exit For
             End If
         Next
-        result = hugo
+        result = bezeichnung
     End Sub
 
     <EditorBrowsableAttribute(EditorBrowsableState.Advanced)>
     Private Sub SubtotBez6_Compute(ByRef result As String)
         ' Set result to the desired field value
-        Dim hugo As String = Nothing
+        Dim bezeichnung As String = Nothing
         For Each element In ReOffPosCollection
             If element.C2.Id = 6 Then
-                hugo = element.C2.Bezeichnung_D
+                bezeichnung = element.C2.Bezeichnung_D
                 Exit For
             End If
         Next
-        result = hugo
+        result = bezeichnung
     End Sub
 #End Region
 
