@@ -311,7 +311,6 @@ Namespace Implementation
                 ' The getter runs first, which lets the reference helper resolve the current
                 ' parent before it is compared or detached.
                 Dim current As Labor = Me.Labor
-                Dim currentID As System.Nullable(Of Integer)
                 ' Parents are compared by reference, so setting the same Labor instance again
                 ' raises no events.
                 If (current Is value) Then
@@ -333,9 +332,7 @@ Namespace Implementation
                         ' LaborChild01_Labor01 to 7.
                         Me.LaborChild01_Labor01 = value.Id
                     Else
-                        ' currentID is never assigned, so clearing the reference always sets the
-                        ' key to Nothing.
-                        Me.LaborChild01_Labor01 = currentID
+                        Me.LaborChild01_Labor01 = Nothing
                     End If
                 End If
                 ' The field is set only after the key, so the reference helper sees a key that
