@@ -260,7 +260,7 @@ Namespace Implementation
         ''' The Details layer reaches the value through the public property. Its writes get the same
         ''' equality check and the same two notifications as any other caller.
         ''' </summary>
-        Private Property __WcfProxy_Bezeichnung As String Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Bezeichnung
+        Private Property IImplementation_Bezeichnung As String Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Bezeichnung
             Get
                 Return Me.Bezeichnung
             End Get
@@ -277,7 +277,7 @@ Namespace Implementation
             
         End Sub
         
-        Private Property __WcfProxy_Id As Integer Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Id
+        Private Property IImplementation_Id As Integer Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Id
             Get
                 Return Me.Id
             End Get
@@ -291,7 +291,7 @@ Namespace Implementation
             
         End Sub
         
-        Private Property __WcfProxy_RowVersion As Byte() Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.RowVersion
+        Private Property IImplementation_RowVersion As Byte() Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.RowVersion
             Get
                 Return Me.RowVersion
             End Get
@@ -309,7 +309,7 @@ Namespace Implementation
         ''' Read-only, so the Details layer can enumerate the related rows but cannot replace the
         ''' collection. Reading goes through the public getter, so the wrapper is initialised first.
         ''' </summary>
-        Private ReadOnly Property __WcfProxy_MWSTDetail As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.MWSTDetail
+        Private ReadOnly Property IImplementation_MWSTDetail As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.MWSTDetail
             Get
                 Return Me.MWSTDetail
             End Get
@@ -330,7 +330,7 @@ Namespace Implementation
         End Property
         Private ___MWSTDetail As Global.Microsoft.LightSwitch.ClientGenerated.Implementation.EntityRefCollection(Of MWSTDetail)
         
-        Private ReadOnly Property __WcfProxy_Medikamente As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Medikamente
+        Private ReadOnly Property IImplementation_Medikamente As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Medikamente
             Get
                 Return Me.Medikamente
             End Get
@@ -346,7 +346,7 @@ Namespace Implementation
         End Property
         Private ___Medikamente As Global.Microsoft.LightSwitch.ClientGenerated.Implementation.EntityRefCollection(Of Medikamente)
         
-        Private ReadOnly Property __WcfProxy_TarifSetItem As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.TarifSetItem
+        Private ReadOnly Property IImplementation_TarifSetItem As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.TarifSetItem
             Get
                 Return Me.TarifSetItem
             End Get
@@ -364,7 +364,7 @@ Namespace Implementation
         End Property
         Private ___TarifSetItem As Global.Microsoft.LightSwitch.ClientGenerated.Implementation.EntityRefCollection(Of TarifSetItem)
         
-        Private ReadOnly Property __WcfProxy_Labor01 As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Labor01
+        Private ReadOnly Property IImplementation_Labor01 As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Labor01
             Get
                 Return Me.Labor01
             End Get
@@ -382,7 +382,7 @@ Namespace Implementation
         End Property
         Private ___Labor01 As Global.Microsoft.LightSwitch.ClientGenerated.Implementation.EntityRefCollection(Of Labor)
         
-        Private ReadOnly Property __WcfProxy_Labor01Collection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Labor01Collection
+        Private ReadOnly Property IImplementation_Labor01Collection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Labor01Collection
             Get
                 Return Me.Labor01Collection
             End Get
@@ -398,7 +398,7 @@ Namespace Implementation
         End Property
         Private ___Labor01Collection As Global.Microsoft.LightSwitch.ClientGenerated.Implementation.EntityRefCollection(Of Labor01)
         
-        Private ReadOnly Property __WcfProxy_Tarif01Collection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Tarif01Collection
+        Private ReadOnly Property IImplementation_Tarif01Collection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.Tarif01Collection
             Get
                 Return Me.Tarif01Collection
             End Get
@@ -414,7 +414,7 @@ Namespace Implementation
         End Property
         Private ___Tarif01Collection As Global.Microsoft.LightSwitch.ClientGenerated.Implementation.EntityRefCollection(Of Tarif01)
         
-        Private ReadOnly Property __WcfProxy_ReOffKopfCollection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.ReOffKopfCollection
+        Private ReadOnly Property IImplementation_ReOffKopfCollection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.ReOffKopfCollection
             Get
                 Return Me.ReOffKopfCollection
             End Get
@@ -430,7 +430,7 @@ Namespace Implementation
         End Property
         Private ___ReOffKopfCollection As Global.Microsoft.LightSwitch.ClientGenerated.Implementation.EntityRefCollection(Of ReOffKopf)
         
-        Private ReadOnly Property __WcfProxy_ReOffPosCollection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.ReOffPosCollection
+        Private ReadOnly Property IImplementation_ReOffPosCollection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.MWST.DetailsClass.IImplementation.ReOffPosCollection
             Get
                 Return Me.ReOffPosCollection
             End Get

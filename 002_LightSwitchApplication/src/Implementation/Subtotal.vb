@@ -322,7 +322,7 @@ Namespace Implementation
         ''' notification order apply when the record is reached through
         ''' DetailsClass.IImplementation.
         ''' </summary>
-        Private Property IdOfIImplementationPrecondition As Integer Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Id
+        Private Property IImplementation_Id As Integer Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Id
             Get
                 Return Me.Id
             End Get
@@ -331,7 +331,7 @@ Namespace Implementation
             End Set
         End Property
         
-        Private Property RowVersionOfIImplementationPrecondition As Byte() Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.RowVersion
+        Private Property IImplementation_RowVersion As Byte() Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.RowVersion
             Get
                 Return Me.RowVersion
             End Get
@@ -340,7 +340,7 @@ Namespace Implementation
             End Set
         End Property
         
-        Private Property Bezeichnung_DOfIImplementationPrecondition As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_D
+        Private Property IImplementation_Bezeichnung_D As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_D
             Get
                 Return Me.Bezeichnung_D
             End Get
@@ -349,7 +349,7 @@ Namespace Implementation
             End Set
         End Property
         
-        Private Property Bezeichnung_FOfIImplementationPrecondition As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_F
+        Private Property IImplementation_Bezeichnung_F As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_F
             Get
                 Return Me.Bezeichnung_F
             End Get
@@ -358,7 +358,7 @@ Namespace Implementation
             End Set
         End Property
         
-        Private Property Bezeichnung_IOfIImplementationPrecondition As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_I
+        Private Property IImplementation_Bezeichnung_I As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_I
             Get
                 Return Me.Bezeichnung_I
             End Get
@@ -367,7 +367,7 @@ Namespace Implementation
             End Set
         End Property
         
-        Private Property Bezeichnung_EOfIImplementationPrecondition As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_E
+        Private Property IImplementation_Bezeichnung_E As String Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Bezeichnung_E
             Get
                 Return Me.Bezeichnung_E
             End Get
@@ -380,7 +380,7 @@ Namespace Implementation
         ''' The interface only exposes the children as IEnumerable and read-only. Replacing a
         ''' collection has to go through the public property.
         ''' </summary>
-        Private ReadOnly Property TarifSetItemOfIImplementationPrecondition As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.TarifSetItem
+        Private ReadOnly Property IImplementation_TarifSetItem As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.TarifSetItem
             Get
                 Return Me.TarifSetItem
             End Get
@@ -400,7 +400,7 @@ Namespace Implementation
         End Property
         Private ___TarifSetItem As EntityRefCollection(Of TarifSetItem)
         
-        Private ReadOnly Property Labor01OfIImplementationPrecondition As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Labor01
+        Private ReadOnly Property IImplementation_Labor01 As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Labor01
             Get
                 Return Me.Labor01
             End Get
@@ -419,7 +419,7 @@ Namespace Implementation
         End Property
         Private ___Labor01 As EntityRefCollection(Of Labor)
         
-        Private ReadOnly Property Labor01CollectionOfIImplementationPrecondition As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Labor01Collection
+        Private ReadOnly Property IImplementation_Labor01Collection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Labor01Collection
             Get
                 Return Me.Labor01Collection
             End Get
@@ -436,7 +436,7 @@ Namespace Implementation
         End Property
         Private ___Labor01Collection As EntityRefCollection(Of Labor01)
         
-        Private ReadOnly Property Tarif01CollectionOfIImplementationPrecondition As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Tarif01Collection
+        Private ReadOnly Property IImplementation_Tarif01Collection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.Tarif01Collection
             Get
                 Return Me.Tarif01Collection
             End Get
@@ -454,7 +454,7 @@ Namespace Implementation
         End Property
         Private ___Tarif01Collection As EntityRefCollection(Of Tarif01)
         
-        Private ReadOnly Property ReOffPosCollectionOfIImplementationPrecondition As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.ReOffPosCollection
+        Private ReadOnly Property IImplementation_ReOffPosCollection As Global.System.Collections.IEnumerable Implements LightSwitchApplication.Subtotal.DetailsClass.IImplementation.ReOffPosCollection
             Get
                 Return Me.ReOffPosCollection
             End Get
