@@ -156,9 +156,7 @@ Public NotInheritable Class FreifelderFelder
         ''' errors.
         ''' </summary>
         Private Shared Function __FreifelderFelder_AllowSaveWithErrors(ByVal e As FreifelderFelder) As Boolean
-            Dim c As Boolean = False
-            
-            Return c
+            Return False
         End Function
         
         Public Sub New()

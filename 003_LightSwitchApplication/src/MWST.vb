@@ -298,8 +298,7 @@ Public NotInheritable Class MWST
         ''' has validation errors.
         ''' </summary>
         Private Shared Function __MWST_AllowSaveWithErrors(ByVal e As MWST) As Boolean
-            Dim c As Boolean = False
-            Return c
+            Return False
         End Function
 
         Public Sub New()

@@ -201,8 +201,7 @@ Public NotInheritable Class MWSTDetail
         ''' Returning True would let invalid rows through.
         ''' </summary>
         Private Shared Function __MWSTDetail_AllowSaveWithErrors(ByVal e As MWSTDetail) As Boolean
-            Dim c As Boolean = False
-            Return c
+            Return False
         End Function
 
         Public Sub New()
@@ -341,8 +340,7 @@ Public NotInheritable Class MWSTDetail
             ''' This returns False, so Id is never made read-only by this rule.
             ''' </summary>
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -373,8 +371,7 @@ Public NotInheritable Class MWSTDetail
             ''' use only.
             ''' </summary>
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As MWSTDetail, ByVal r As EntityValidationResultsBuilder)
@@ -399,8 +396,7 @@ Public NotInheritable Class MWSTDetail
             ''' Prozent is never read-only by this rule.
             ''' </summary>
             Private Shared Function _Prozent_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -429,8 +425,7 @@ Public NotInheritable Class MWSTDetail
             End Sub
 
             Private Shared Function _Gültig_Ab_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -458,8 +453,7 @@ Public NotInheritable Class MWSTDetail
             End Sub
 
             Private Shared Function _Gültig_bis_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -486,8 +480,7 @@ Public NotInheritable Class MWSTDetail
             End Sub
 
             Private Shared Function _Code_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -512,8 +505,7 @@ Public NotInheritable Class MWSTDetail
             End Sub
 
             Private Shared Function _Bezeichnung_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -538,8 +530,7 @@ Public NotInheritable Class MWSTDetail
             End Sub
 
             Private Shared Function _MWSTDetailCollection_ComputeIsReadOnly(ByVal e As MWSTDetail) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>

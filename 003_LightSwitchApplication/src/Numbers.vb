@@ -226,8 +226,7 @@ Public NotInheritable Class Numbers
         Private Shared Function [__Numbers_AllowSaveWithErrors](e As Numbers) As Boolean
             ' Returns False for every entity, so the result never depends on the entity's
             ' state.
-            Dim c As Boolean = False
-            Return c
+            Return False
         End Function
 
         Public Sub New()
@@ -388,8 +387,7 @@ Public NotInheritable Class Numbers
             Private Shared Function _Id_ComputeIsReadOnly(e As Numbers) As Boolean
                 ' This check never makes Id read-only. Every property in this class uses the
                 ' same constant False.
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -419,8 +417,7 @@ Public NotInheritable Class Numbers
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(e As Numbers) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -445,8 +442,7 @@ Public NotInheritable Class Numbers
             End Sub
 
             Private Shared Function _Name_ComputeIsReadOnly(e As Numbers) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -471,8 +467,7 @@ Public NotInheritable Class Numbers
             End Sub
 
             Private Shared Function _Prefix_ComputeIsReadOnly(e As Numbers) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -497,8 +492,7 @@ Public NotInheritable Class Numbers
             End Sub
 
             Private Shared Function _Number_ComputeIsReadOnly(e As Numbers) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>

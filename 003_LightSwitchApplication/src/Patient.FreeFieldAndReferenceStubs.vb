@@ -41,8 +41,7 @@ Partial Public NotInheritable Class Patient
             ''' same holds for every ComputeIsReadOnly in this set.
             ''' </summary>
             Private Shared Function _Frei1_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             ''' <summary>
             ''' Adds nothing to the results, so Frei1 gets no entity-level check from this rule. An
@@ -81,8 +80,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei2, state)
             End Sub
             Private Shared Function _Frei2_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei2_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -99,8 +97,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei3, state)
             End Sub
             Private Shared Function _Frei3_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei3_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -117,8 +114,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei4, state)
             End Sub
             Private Shared Function _Frei4_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei4_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -135,8 +131,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei5, state)
             End Sub
             Private Shared Function _Frei5_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei5_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -153,8 +148,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei6, state)
             End Sub
             Private Shared Function _Frei6_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei6_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -171,8 +165,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei7, state)
             End Sub
             Private Shared Function _Frei7_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei7_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -189,8 +182,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei8, state)
             End Sub
             Private Shared Function _Frei8_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei8_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -207,8 +199,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei9, state)
             End Sub
             Private Shared Function _Frei9_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei9_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -225,8 +216,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei10, state)
             End Sub
             Private Shared Function _Frei10_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei10_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -243,8 +233,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei11, state)
             End Sub
             Private Shared Function _Frei11_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei11_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -261,8 +250,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Frei12, state)
             End Sub
             Private Shared Function _Frei12_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Frei12_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -288,8 +276,7 @@ Partial Public NotInheritable Class Patient
             ''' Validate below shows, with no check of their own. A null link is accepted here.
             ''' </summary>
             Private Shared Function _PlzOrt_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _PlzOrt_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -339,8 +326,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._e_plzOrt, state)
             End Sub
             Private Shared Function _e_plzOrt_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _e_plzOrt_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -367,8 +353,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Ag_PlzOrt, state)
             End Sub
             Private Shared Function _Ag_PlzOrt_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Ag_PlzOrt_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -396,8 +381,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Land, state)
             End Sub
             Private Shared Function _Land_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Land_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -423,8 +407,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._e_Land, state)
             End Sub
             Private Shared Function _e_Land_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _e_Land_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -450,8 +433,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._ag_Land, state)
             End Sub
             Private Shared Function _ag_Land_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _ag_Land_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub
@@ -478,8 +460,7 @@ Partial Public NotInheritable Class Patient
                 callback(details, details._Numbers, state)
             End Sub
             Private Shared Function _Numbers_ComputeIsReadOnly(ByVal e As Patient) As Boolean
-                Dim x = False
-                Return x
+                Return False
             End Function
             Private Shared Sub _Numbers_Validate(ByVal e As Patient, ByVal results As EntityValidationResultsBuilder)
             End Sub

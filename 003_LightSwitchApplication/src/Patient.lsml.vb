@@ -259,8 +259,7 @@ Partial Public NotInheritable Class Patient
         ''' callback never lets a Patient with validation errors through to save.
         ''' </summary>
         Private Shared Function __Patient_AllowSaveWithErrors(ByVal e As Patient) As Boolean
-            Dim skipValidation As Boolean = False
-            Return skipValidation
+            Return False
         End Function
         ''' <summary>
         ''' A public parameterless constructor is kept alongside the shared one.

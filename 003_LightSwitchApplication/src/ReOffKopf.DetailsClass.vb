@@ -152,8 +152,7 @@ Partial Public NotInheritable Class ReOffKopf
         ''' every header record.
         ''' </summary>
         Private Shared Function __ReOffKopf_AllowSaveWithErrors(e As ReOffKopf) As Boolean
-            Dim _result = False
-            Return _result
+            Return False
         End Function
         
         Public Sub New()
