@@ -53,22 +53,22 @@ Namespace Implementation
             ' Each value goes through its property setter, so the new entity raises change
             ' notifications as it is filled. A value equal to the field's default, such as ID 0,
             ' raises nothing.
-            Dim currentLabor01 As New Labor01()
-            currentLabor01.Id = ID
-            currentLabor01.RowVersion = rowVersion
-            currentLabor01.Erfassungscode = erfassungscode
-            currentLabor01.Laborcode = laborcode
+            Dim newLabor01 As New Labor01()
+            newLabor01.Id = ID
+            newLabor01.RowVersion = rowVersion
+            newLabor01.Erfassungscode = erfassungscode
+            newLabor01.Laborcode = laborcode
             ' Only the German description is taken here. Leistung_F, Leistung_I and Leistung_E
             ' stay Nothing until set.
-            currentLabor01.Leistung_D = leistung_D
-            currentLabor01.Tp_Position = tp_Position
-            currentLabor01.Tp_Fr_Proz = tp_Fr_Proz
+            newLabor01.Leistung_D = leistung_D
+            newLabor01.Tp_Position = tp_Position
+            newLabor01.Tp_Fr_Proz = tp_Fr_Proz
             ' Only the raw keys are set. The MWST and Subtotal navigation properties resolve from
             ' them later.
-            currentLabor01.Labor01_MWST = labor01_MWST
-            currentLabor01.Labor01_Subtotal = labor01_Subtotal
+            newLabor01.Labor01_MWST = labor01_MWST
+            newLabor01.Labor01_Subtotal = labor01_Subtotal
 
-            Return currentLabor01
+            Return newLabor01
         End Function
 
         #End Region

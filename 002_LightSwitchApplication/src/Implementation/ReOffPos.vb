@@ -584,19 +584,19 @@ Namespace Implementation
                 ' The old value is read through the property rather than the field. That way the
                 ' reference can fill the field first, and the comparison and detach below work on
                 ' the resolved header, not on a field that may still be empty.
-                Dim local = Me.ReOffKopf
+                Dim previous = Me.ReOffKopf
                 ' Reference identity decides, not Equals. Assigning the header already held does
                 ' nothing and raises no events.
-                If (local Is value) = False Then
+                If (previous Is value) = False Then
                     ' Without this detach step, moving the row from header 7 to header 12 would
                     ' leave it in the collections of both headers.
-                    If (local Is Nothing) = False Then
+                    If (previous Is Nothing) = False Then
                         ' The field is cleared and the reference told before the old header's
                         ' collection drops this row. During the removal the row therefore no
                         ' longer points at that header.
                         Me._ReOffKopf = Nothing
                         Me.__ReOffKopf.OnValueSet
-                        local.ReOffPosCollection.Remove(Me)
+                        previous.ReOffPosCollection.Remove(Me)
                     End If
                     ' The key follows the object only while the entity has a host. Without one,
                     ' the key keeps its previous value and only the object changes. Moving from
@@ -643,12 +643,12 @@ Namespace Implementation
             Set
                 ' Same steps as the ReOffKopf setter: detach from the old Subtotal, write the key
                 ' (0 when cleared) while hosted, store the value, attach, then notify twice.
-                Dim local = Me.C2
-                If (local Is value) = False Then
-                    If (local Is Nothing) = False Then
+                Dim previous = Me.C2
+                If (previous Is value) = False Then
+                    If (previous Is Nothing) = False Then
                         Me._C2 = Nothing
                         Me.__C2.OnValueSet
-                        local.ReOffPosCollection.Remove(Me)
+                        previous.ReOffPosCollection.Remove(Me)
                     End If
                     If (Me.___Host Is Nothing) = False Then
                         If (value Is Nothing) = False Then
@@ -680,12 +680,12 @@ Namespace Implementation
             Set
                 ' Same steps as the ReOffKopf setter, using ReOffPos_MWST and the rate's
                 ' ReOffPosCollection.
-                Dim local = Me.MWST
-                If (local Is value) = False Then
-                    If (local Is Nothing) = False Then
+                Dim previous = Me.MWST
+                If (previous Is value) = False Then
+                    If (previous Is Nothing) = False Then
                         Me._MWST = Nothing
                         Me.__MWST.OnValueSet
-                        local.ReOffPosCollection.Remove(Me)
+                        previous.ReOffPosCollection.Remove(Me)
                     End If
                     If (Me.___Host Is Nothing) = False Then
                         If (value Is Nothing) = False Then
@@ -717,12 +717,12 @@ Namespace Implementation
             Set
                 ' Same steps as the ReOffKopf setter, using ReOffPos_Mitarbeiter and the staff
                 ' member's ReOffPosCollection.
-                Dim local = Me.erfasst_fuer
-                If (local Is value) = False Then
-                    If (local Is Nothing) = False Then
+                Dim previous = Me.erfasst_fuer
+                If (previous Is value) = False Then
+                    If (previous Is Nothing) = False Then
                         Me._erfasst_fuer = Nothing
                         Me.__erfasst_fuer.OnValueSet
-                        local.ReOffPosCollection.Remove(Me)
+                        previous.ReOffPosCollection.Remove(Me)
                     End If
                     If (Me.___Host Is Nothing) = False Then
                         If (value Is Nothing) = False Then

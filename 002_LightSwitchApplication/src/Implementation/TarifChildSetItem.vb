@@ -227,20 +227,20 @@ Namespace Implementation
             Set(value As TarifSetItem)
                 ' Reading the property first forces the reference to be resolved, so an unloaded
                 ' parent still counts as the current one and is unlinked below.
-                Dim __cur As TarifSetItem = Me.TarifID
+                Dim oldValue As TarifSetItem = Me.TarifID
 
                 ' Assigning the parent it already has returns here and raises no events.
-                If __cur Is value Then
+                If oldValue Is value Then
                     Return
                 End If
 
                 ' The old link is cleared and its reference told before the child leaves the old
                 ' parent's collection, so that collection sees a child that no longer points back
                 ' to it.
-                If __cur IsNot Nothing Then
+                If oldValue IsNot Nothing Then
                     Me._TarifID = Nothing
                     Me.__TarifID.OnValueSet()
-                    __cur.TarifChildSetItem.Remove(Me)
+                    oldValue.TarifChildSetItem.Remove(Me)
                 End If
 
                 ' The key column is written only when a host is attached. Without one only the
