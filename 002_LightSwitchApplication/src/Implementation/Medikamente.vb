@@ -1158,7 +1158,7 @@ Public Class Medikamente
 
 #End Region
 
-#Region "IDetailsClassImplementation Members"
+#Region "IImplementation Members"
 
 
     ''' <summary>

@@ -347,7 +347,7 @@ Namespace Implementation
     
         #End Region
     
-        #Region "Query Implementation"
+        #Region "Factory Method"
     
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
         Public Overloads Shared Function CreateModusTarifChild(ByVal ID As Integer, ByVal rowVersion() As Byte, ByVal tp_Wert As Decimal, ByVal gueltig_ab As Date, ByVal modusTarifChild_ModusTarif As Integer) As ModusTarifChild
@@ -715,7 +715,7 @@ Namespace Implementation
         
         #End Region
         
-        #Region "Query Implementation"
+        #Region "Factory Method"
     
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
         Public Overloads Shared Function CreateModusLabor(ByVal ID As Integer, ByVal rowVersion() As Byte, ByVal bezeichnung As String, ByVal labor As Integer) As ModusLabor

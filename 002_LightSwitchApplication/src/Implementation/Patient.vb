@@ -2372,7 +2372,7 @@ Namespace Implementation
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs([property]))
         End Sub
 
-        #Region "IPatient.DetailsClass.IImplementation"
+        #Region "IImplementation Members"
         ' This property is implemented by Microsoft LightSwitch
         Private Property IImplementation_Id As Integer Implements LightSwitchApplication.Patient.DetailsClass.IImplementation.Id
             Get

@@ -315,7 +315,7 @@ Namespace Implementation
             _ReOffPosCollection = New DataServiceCollection(Of ReOffPos)(Nothing, Global.System.Data.Services.Client.TrackingMode.None)
         End Sub
         
-        #Region "INotifyPropertyChanged EntityInterface Members"
+        #Region "IImplementation Members"
         
         ''' <summary>
         ''' The interface members forward to the public properties, so the same equality checks and

@@ -218,7 +218,7 @@ Namespace Implementation
 
 #End Region
 
-#Region "IZahlungskonditionen Members"
+#Region "IImplementation Members"
 
         ''' <summary>
         ''' These interface members forward to the public properties, so a change made through the
