@@ -209,7 +209,7 @@ Public NotInheritable Class Country
             ' Reading one shared field of PropertySetProperties makes the runtime run that
             ' class's field initialisers first, so every property entry exists before
             ' DetailsClass is used. Removing this line leaves that timing to the runtime.
-            Dim entry1 = Country.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = Country.DetailsClass.PropertySetProperties.Id
         End Sub
         Private Shared Function __Country_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.Country)) As LightSwitchApplication.Country
             ' This factory passes the entity set through to the one-argument constructor, so

@@ -134,8 +134,8 @@ Public NotInheritable Class FreifelderFelder
                 New Func(Of FreifelderFelder, Boolean)(AddressOf __FreifelderFelder_AllowSaveWithErrors))
             ' Reading one field of PropertySetProperties forces its shared initializers to
             ' run, so all four property entries exist by the time this static constructor
-            ' returns. The local c is never used. Removing the line drops that guarantee.
-            Dim c As EntityStorageProperty(Of FreifelderFelder, FreifelderFelder.DetailsClass, Integer).Entry = PropertySetProperties.Id
+            ' returns. The local initializeEntry is never used. Removing the line drops that guarantee.
+            Dim initializeEntry As EntityStorageProperty(Of FreifelderFelder, FreifelderFelder.DetailsClass, Integer).Entry = PropertySetProperties.Id
         End Sub
         
         Private Shared Function __FreifelderFelder_CreateNew(ByVal es As EntitySet(Of FreifelderFelder)) As FreifelderFelder

@@ -82,7 +82,7 @@ Public NotInheritable Class FreifelderGruppe
         
         Shared Sub New()
             __FreifelderGruppeEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of FreifelderGruppe, FreifelderGruppe.DetailsClass).Entry(AddressOf __FreifelderGruppe_CreateNew, AddressOf __FreifelderGruppe_Created, AddressOf __FreifelderGruppe_AllowSaveWithErrors)
-            Dim entry1 = FreifelderGruppe.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = FreifelderGruppe.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __FreifelderGruppe_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.FreifelderGruppe)) As LightSwitchApplication.FreifelderGruppe

@@ -349,7 +349,7 @@ Partial Public NotInheritable Class Garant
         
         Shared Sub New()
             __GarantEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Garant, Garant.DetailsClass).Entry(AddressOf __Garant_CreateNew, AddressOf __Garant_Created, AddressOf __Garant_AllowSaveWithErrors)
-            Dim entry1 = Garant.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = Garant.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __Garant_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.Garant)) As LightSwitchApplication.Garant

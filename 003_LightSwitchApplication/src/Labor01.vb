@@ -282,7 +282,7 @@ Public NotInheritable Class Labor01
             ' finish before this constructor returns. Every property entry therefore exists before
             ' any Labor01 instance asks for it. The local itself is never read, so keep the access
             ' if you tidy this constructor.
-            Dim c As EntityStorageProperty(Of Labor01, DetailsClass, Int32).Entry = PropertySetProperties.Id
+            Dim initializeEntry As EntityStorageProperty(Of Labor01, DetailsClass, Int32).Entry = PropertySetProperties.Id
         End Sub
  
         ''' <summary>

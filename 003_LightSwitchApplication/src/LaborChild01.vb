@@ -98,7 +98,7 @@ Public NotInheritable Class LaborChild01
         
         Shared Sub New()
             __LaborChild01Entry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of LaborChild01, LaborChild01.DetailsClass).Entry(AddressOf __LaborChild01_CreateNew, AddressOf __LaborChild01_Created, AddressOf __LaborChild01_AllowSaveWithErrors)
-            Dim entry1 = LaborChild01.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = LaborChild01.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __LaborChild01_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.LaborChild01)) As LightSwitchApplication.LaborChild01

@@ -128,7 +128,7 @@ Public NotInheritable Class LaborChildSetItem
         
         Shared Sub New()
             __LaborChildSetItemEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of LaborChildSetItem, LaborChildSetItem.DetailsClass).Entry(AddressOf __LaborChildSetItem_CreateNew, AddressOf __LaborChildSetItem_Created, AddressOf __LaborChildSetItem_AllowSaveWithErrors)
-            Dim entry1 = LaborChildSetItem.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = LaborChildSetItem.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __LaborChildSetItem_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.LaborChildSetItem)) As LightSwitchApplication.LaborChildSetItem

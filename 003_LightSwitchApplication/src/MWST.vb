@@ -279,7 +279,7 @@ Public NotInheritable Class MWST
             ' with validation errors. The entry is shared, so every MWST instance uses these
             ' same hooks.
             __MWSTEntry = New Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass).Entry(New Func(Of Global.Microsoft.LightSwitch.Framework.EntitySet(Of MWST), MWST)(AddressOf __MWST_CreateNew), New Action(Of MWST)(AddressOf __MWST_Created), New Func(Of MWST, Boolean)(AddressOf __MWST_AllowSaveWithErrors))
-            Dim c As Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of MWST, MWST.DetailsClass, String).Entry = MWST.DetailsClass.PropertySetProperties.Bezeichnung
+            Dim initializeEntry As Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of MWST, MWST.DetailsClass, String).Entry = MWST.DetailsClass.PropertySetProperties.Bezeichnung
         End Sub
 
         ''' <summary>

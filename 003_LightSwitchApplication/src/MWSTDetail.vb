@@ -180,7 +180,7 @@ Public NotInheritable Class MWSTDetail
             ' Reading one shared field of PropertySetProperties makes its shared initializers run
             ' no later than this point. That way every property entry exists once DetailsClass is
             ' initialized. The local variable is only there to force that read.
-            Dim c As EntityStorageProperty(Of MWSTDetail, MWSTDetail.DetailsClass, Integer).Entry = MWSTDetail.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry As EntityStorageProperty(Of MWSTDetail, MWSTDetail.DetailsClass, Integer).Entry = MWSTDetail.DetailsClass.PropertySetProperties.Id
         End Sub
 
         ''' <summary>

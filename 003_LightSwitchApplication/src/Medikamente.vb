@@ -378,7 +378,7 @@ Public NotInheritable Class Medikamente
         
         Shared Sub New()
             __MedikamenteEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Medikamente, Medikamente.DetailsClass).Entry(AddressOf __Medikamente_CreateNew, AddressOf __Medikamente_Created, AddressOf __Medikamente_AllowSaveWithErrors)
-            Dim entry1 = Medikamente.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = Medikamente.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __Medikamente_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.Medikamente)) As LightSwitchApplication.Medikamente

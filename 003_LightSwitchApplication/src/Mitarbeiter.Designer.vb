@@ -379,7 +379,7 @@ Partial Public NotInheritable Class Mitarbeiter
         
         Shared Sub New()
             __MitarbeiterEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Mitarbeiter, Mitarbeiter.DetailsClass).Entry(AddressOf __Mitarbeiter_CreateNew, AddressOf __Mitarbeiter_Created, AddressOf __Mitarbeiter_AllowSaveWithErrors)
-            Dim entry1 = Mitarbeiter.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = Mitarbeiter.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __Mitarbeiter_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.Mitarbeiter)) As LightSwitchApplication.Mitarbeiter

@@ -244,8 +244,8 @@ Public NotInheritable Class ModusLabor
             __ModusLaborEntry = New EntityDetails(Of ModusLabor, ModusLabor.DetailsClass).Entry(AddressOf __ModusLabor_CreateNew, AddressOf __ModusLabor_Created, AddressOf __ModusLabor_AllowSaveWithErrors)
             ' Reading one shared field of PropertySetProperties makes its shared initializers run
             ' as part of this class's static setup. That way every property entry exists once
-            ' DetailsClass is ready. The local c is never read; the access itself is the point.
-            Dim c As EntityStorageProperty(Of ModusLabor, ModusLabor.DetailsClass, Integer).Entry = PropertySetProperties.Id
+            ' DetailsClass is ready. The local initializeEntry is never read; the access itself is the point.
+            Dim initializeEntry As EntityStorageProperty(Of ModusLabor, ModusLabor.DetailsClass, Integer).Entry = PropertySetProperties.Id
         End Sub
 
         Public Sub New()

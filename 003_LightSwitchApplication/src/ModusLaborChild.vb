@@ -88,7 +88,7 @@ Public NotInheritable Class ModusLaborChild
         
         Shared Sub New()
             __ModusLaborChildEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of ModusLaborChild, ModusLaborChild.DetailsClass).Entry(AddressOf __ModusLaborChild_CreateNew, AddressOf __ModusLaborChild_Created, AddressOf __ModusLaborChild_AllowSaveWithErrors)
-            Dim entry1 = ModusLaborChild.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = ModusLaborChild.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __ModusLaborChild_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.ModusLaborChild)) As LightSwitchApplication.ModusLaborChild

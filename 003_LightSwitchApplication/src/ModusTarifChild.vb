@@ -88,7 +88,7 @@ Public NotInheritable Class ModusTarifChild
         
         Shared Sub New()
             __ModusTarifChildEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of ModusTarifChild, ModusTarifChild.DetailsClass).Entry(AddressOf __ModusTarifChild_CreateNew, AddressOf __ModusTarifChild_Created, AddressOf __ModusTarifChild_AllowSaveWithErrors)
-            Dim entry1 = ModusTarifChild.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = ModusTarifChild.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __ModusTarifChild_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.ModusTarifChild)) As LightSwitchApplication.ModusTarifChild

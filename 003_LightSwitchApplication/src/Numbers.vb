@@ -208,7 +208,7 @@ Public NotInheritable Class Numbers
             ' shared initializers here. This way every property entry exists before the first
             ' DetailsClass instance is built. The local variable only exists to perform that
             ' read.
-            Dim c As EntityStorageProperty(Of Numbers, DetailsClass, Integer).Entry = [PropertySetProperties].[Id]
+            Dim initializeEntry As EntityStorageProperty(Of Numbers, DetailsClass, Integer).Entry = [PropertySetProperties].[Id]
         End Sub
 
         Private Shared Function [__Numbers_CreateNew](es As EntitySet(Of Numbers)) As Numbers

@@ -128,7 +128,7 @@ Partial Public NotInheritable Class ReOffKopf
             ' DetailsClass is used, so these delegates stay fixed for the life of the program.
             __ReOffKopfEntry = New EntityDetails(Of ReOffKopf, DetailsClass).Entry(AddressOf __ReOffKopf_CreateNew, AddressOf __ReOffKopf_Created, AddressOf __ReOffKopf_AllowSaveWithErrors)
             
-            Dim propertyId As EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Entry = PropertySetProperties.Id
+            Dim initializeEntry As EntityStorageProperty(Of ReOffKopf, DetailsClass, Integer).Entry = PropertySetProperties.Id
             
         End Sub
         

@@ -356,7 +356,7 @@ Partial Public NotInheritable Class ReOffPos
         
         Shared Sub New()
             __ReOffPosEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of ReOffPos, ReOffPos.DetailsClass).Entry(AddressOf __ReOffPos_CreateNew, AddressOf __ReOffPos_Created, AddressOf __ReOffPos_AllowSaveWithErrors)
-            Dim entry1 = ReOffPos.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = ReOffPos.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __ReOffPos_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.ReOffPos)) As LightSwitchApplication.ReOffPos

@@ -58,7 +58,7 @@ Public NotInheritable Class Table1Item
         
         Shared Sub New()
             __Table1ItemEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Table1Item, Table1Item.DetailsClass).Entry(AddressOf __Table1Item_CreateNew, AddressOf __Table1Item_Created, AddressOf __Table1Item_AllowSaveWithErrors)
-            Dim entry1 = Table1Item.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = Table1Item.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __Table1Item_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.Table1Item)) As LightSwitchApplication.Table1Item

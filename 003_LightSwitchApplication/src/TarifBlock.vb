@@ -102,7 +102,7 @@ Public NotInheritable Class TarifBlock
         
         Shared Sub New()
             __TarifBlockEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of TarifBlock, TarifBlock.DetailsClass).Entry(AddressOf __TarifBlock_CreateNew, AddressOf __TarifBlock_Created, AddressOf __TarifBlock_AllowSaveWithErrors)
-            Dim entry1 = TarifBlock.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = TarifBlock.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __TarifBlock_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.TarifBlock)) As LightSwitchApplication.TarifBlock

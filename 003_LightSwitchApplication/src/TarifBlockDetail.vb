@@ -222,9 +222,9 @@ Public NotInheritable Class TarifBlockDetail
 
             ' Reading this shared field forces PropertySetProperties to run its shared
             ' initializers now. That way every property entry exists before the first instance is
-            ' built or any getter looks one up. p1 is not read afterwards, because the read itself
+            ' built or any getter looks one up. initializeEntry is not read afterwards, because the read itself
             ' is the point. Without it, the entries would be created on first use instead.
-            Dim p1 = PropertySetProperties.Id
+            Dim initializeEntry = PropertySetProperties.Id
             
         End Sub
 

@@ -98,7 +98,7 @@ Public NotInheritable Class TarifChild01
         
         Shared Sub New()
             __TarifChild01Entry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of TarifChild01, TarifChild01.DetailsClass).Entry(AddressOf __TarifChild01_CreateNew, AddressOf __TarifChild01_Created, AddressOf __TarifChild01_AllowSaveWithErrors)
-            Dim entry1 = TarifChild01.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = TarifChild01.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __TarifChild01_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.TarifChild01)) As LightSwitchApplication.TarifChild01

@@ -273,7 +273,7 @@ Public NotInheritable Class TarifSetItem
             ' initialisers first. Every Entry is therefore built before any DetailsClass instance
             ' looks one up. The local is never read again, because the read is the only point of
             ' the line.
-            Dim c As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of TarifSetItem, TarifSetItem.DetailsClass, Integer).Entry = TarifSetItem.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of TarifSetItem, TarifSetItem.DetailsClass, Integer).Entry = TarifSetItem.DetailsClass.PropertySetProperties.Id
 
         End Sub
 

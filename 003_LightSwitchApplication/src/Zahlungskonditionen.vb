@@ -92,7 +92,7 @@ Public NotInheritable Class Zahlungskonditionen
         
         Shared Sub New()
             __ZahlungskonditionenEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Zahlungskonditionen, Zahlungskonditionen.DetailsClass).Entry(AddressOf __Zahlungskonditionen_CreateNew, AddressOf __Zahlungskonditionen_Created, AddressOf __Zahlungskonditionen_AllowSaveWithErrors)
-            Dim entry1 = Zahlungskonditionen.DetailsClass.PropertySetProperties.Id
+            Dim initializeEntry = Zahlungskonditionen.DetailsClass.PropertySetProperties.Id
         End Sub
         
         Private Shared Function __Zahlungskonditionen_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.Zahlungskonditionen)) As LightSwitchApplication.Zahlungskonditionen
