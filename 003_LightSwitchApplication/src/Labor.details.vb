@@ -1079,7 +1079,7 @@ Public NotInheritable Class Labor
             Private Shared Function _LaborChildSetItem_GetReferencedEntities( _
                 ByVal details As DetailsClass) _
                 As Global.System.Collections.Generic.IEnumerable(Of LightSwitchApplication.LaborChildSetItem)
-                Return DirectCast(details, EntityDetails(Of Labor, DetailsClass)).GetReferencedEntities(Of LightSwitchApplication.LaborChildSetItem, LightSwitchApplication.LaborChildSetItem.DetailsClass)( _
+                Return details.GetReferencedEntities(Of LightSwitchApplication.LaborChildSetItem, LightSwitchApplication.LaborChildSetItem.DetailsClass)( _
                     LightSwitchApplication.Labor.DetailsClass.PropertySetProperties.LaborChildSetItem, _
                     details._LaborChildSetItem)
             End Function

@@ -601,9 +601,8 @@ Public NotInheritable Class MWST
 
             Private Shared Function _MWSTDetail_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.MWSTDetail)
                 ' The typed view goes through the shared MWSTDetail entry and this instance's
-                ' _MWSTDetail field. The cast to the base EntityDetails type is what gives
-                ' access to GetReferencedEntities here.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.MWSTDetail, Global.LightSwitchApplication.MWSTDetail.DetailsClass)(MWST.DetailsClass.PropertySetProperties.MWSTDetail, d._MWSTDetail)
+                ' _MWSTDetail field.
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.MWSTDetail, Global.LightSwitchApplication.MWSTDetail.DetailsClass)(MWST.DetailsClass.PropertySetProperties.MWSTDetail, d._MWSTDetail)
             End Function
 
             Private Shared Function _MWSTDetail_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
@@ -619,7 +618,7 @@ Public NotInheritable Class MWST
             Private Shared Function _Medikamente_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.Medikamente)
                 ' The typed view goes through the Medikamente entry and this instance's
                 ' _Medikamente field.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.Medikamente, Global.LightSwitchApplication.Medikamente.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Medikamente, d._Medikamente)
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.Medikamente, Global.LightSwitchApplication.Medikamente.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Medikamente, d._Medikamente)
             End Function
 
             Private Shared Function _Medikamente_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
@@ -634,7 +633,7 @@ Public NotInheritable Class MWST
             Private Shared Function _TarifSetItem_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.TarifSetItem)
                 ' The typed view goes through the TarifSetItem entry and this instance's
                 ' _TarifSetItem field.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.TarifSetItem, Global.LightSwitchApplication.TarifSetItem.DetailsClass)(MWST.DetailsClass.PropertySetProperties.TarifSetItem, d._TarifSetItem)
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.TarifSetItem, Global.LightSwitchApplication.TarifSetItem.DetailsClass)(MWST.DetailsClass.PropertySetProperties.TarifSetItem, d._TarifSetItem)
             End Function
 
             Private Shared Function _TarifSetItem_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
@@ -649,7 +648,7 @@ Public NotInheritable Class MWST
             Private Shared Function _Labor01_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.Labor)
                 ' The entry and field are named Labor01, but the element type is Labor, so
                 ' both generic arguments are Labor.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.Labor, Global.LightSwitchApplication.Labor.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Labor01, d._Labor01)
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.Labor, Global.LightSwitchApplication.Labor.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Labor01, d._Labor01)
             End Function
 
             Private Shared Function _Labor01_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
@@ -664,7 +663,7 @@ Public NotInheritable Class MWST
 
             Private Shared Function _Labor01Collection_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.Labor01)
                 ' The element type here is Labor01, unlike the Labor01 relation above.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.Labor01, Global.LightSwitchApplication.Labor01.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Labor01Collection, d._Labor01Collection)
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.Labor01, Global.LightSwitchApplication.Labor01.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Labor01Collection, d._Labor01Collection)
             End Function
 
             Private Shared Function _Labor01Collection_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
@@ -680,7 +679,7 @@ Public NotInheritable Class MWST
             Private Shared Function _Tarif01Collection_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.Tarif01)
                 ' The typed view goes through the Tarif01Collection entry and this instance's
                 ' _Tarif01Collection field.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.Tarif01, Global.LightSwitchApplication.Tarif01.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Tarif01Collection, d._Tarif01Collection)
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.Tarif01, Global.LightSwitchApplication.Tarif01.DetailsClass)(MWST.DetailsClass.PropertySetProperties.Tarif01Collection, d._Tarif01Collection)
             End Function
 
             Private Shared Function _Tarif01Collection_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
@@ -695,7 +694,7 @@ Public NotInheritable Class MWST
             Private Shared Function _ReOffKopfCollection_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.ReOffKopf)
                 ' The typed view goes through the ReOffKopfCollection entry and this
                 ' instance's _ReOffKopfCollection field.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.ReOffKopf, Global.LightSwitchApplication.ReOffKopf.DetailsClass)(MWST.DetailsClass.PropertySetProperties.ReOffKopfCollection, d._ReOffKopfCollection)
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.ReOffKopf, Global.LightSwitchApplication.ReOffKopf.DetailsClass)(MWST.DetailsClass.PropertySetProperties.ReOffKopfCollection, d._ReOffKopfCollection)
             End Function
 
             Private Shared Function _ReOffKopfCollection_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
@@ -710,7 +709,7 @@ Public NotInheritable Class MWST
             Private Shared Function _ReOffPosCollection_GetReferencedEntities(ByVal d As MWST.DetailsClass) As IEnumerable(Of Global.LightSwitchApplication.ReOffPos)
                 ' The typed view goes through the ReOffPosCollection entry and this instance's
                 ' _ReOffPosCollection field.
-                Return DirectCast(d, Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of MWST, MWST.DetailsClass)).GetReferencedEntities(Of Global.LightSwitchApplication.ReOffPos, Global.LightSwitchApplication.ReOffPos.DetailsClass)(MWST.DetailsClass.PropertySetProperties.ReOffPosCollection, d._ReOffPosCollection)
+                Return d.GetReferencedEntities(Of Global.LightSwitchApplication.ReOffPos, Global.LightSwitchApplication.ReOffPos.DetailsClass)(MWST.DetailsClass.PropertySetProperties.ReOffPosCollection, d._ReOffPosCollection)
             End Function
 
             Private Shared Function _ReOffPosCollection_GetEntityCollection(ByVal d As MWST.DetailsClass) As System.Collections.IEnumerable
