@@ -234,13 +234,11 @@ Public NotInheritable Class Language
             End Sub
             
             Private Shared Function _Id_GetImplementationValue(ByVal d As DetailsClass) As Integer
-                ' DirectCast throws InvalidCastException if the implementation entity does not
-                ' implement IImplementation. The same applies to every Get and Set below.
-                Return DirectCast(d.ImplementationEntity,IImplementation).Id
+                Return d.ImplementationEntity.Id
             End Function
             
             Private Shared Sub _Id_SetImplementationValue(ByVal d As DetailsClass, ByVal v As Integer)
-                DirectCast(d.ImplementationEntity,IImplementation).Id = v
+                d.ImplementationEntity.Id = v
             End Sub
             
             ''' <summary>
@@ -266,11 +264,11 @@ Public NotInheritable Class Language
             End Sub
             
             Private Shared Function _RowVersion_GetImplementationValue(ByVal d As DetailsClass) As Byte()
-                Return DirectCast(d.ImplementationEntity,IImplementation).RowVersion
+                Return d.ImplementationEntity.RowVersion
             End Function
             
             Private Shared Sub _RowVersion_SetImplementationValue(ByVal d As DetailsClass, ByVal v As Byte())
-                DirectCast(d.ImplementationEntity,IImplementation).RowVersion = v
+                d.ImplementationEntity.RowVersion = v
             End Sub
             
             Private Shared Sub _RowVersion_OnValueChanged(ByVal e As Language)
@@ -289,11 +287,11 @@ Public NotInheritable Class Language
             End Sub
             
             Private Shared Function _Bezeichnung_GetImplementationValue(ByVal d As DetailsClass) As String
-                Return DirectCast(d.ImplementationEntity,IImplementation).Bezeichnung
+                Return d.ImplementationEntity.Bezeichnung
             End Function
             
             Private Shared Sub _Bezeichnung_SetImplementationValue(ByVal d As DetailsClass, ByVal v As String)
-                DirectCast(d.ImplementationEntity,IImplementation).Bezeichnung = v
+                d.ImplementationEntity.Bezeichnung = v
             End Sub
             
             Private Shared Sub _Bezeichnung_OnValueChanged(ByVal e As Language)
