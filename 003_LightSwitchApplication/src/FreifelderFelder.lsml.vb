@@ -44,10 +44,10 @@ Public NotInheritable Class FreifelderFelder
     <GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "11.0.0.0")> _
     Private ReadOnly Property DataWorkspace() As DataWorkspace
         Get
-            ' DirectCast through Object throws InvalidCastException if the workspace that owns
+            ' DirectCast throws InvalidCastException if the workspace that owns
             ' the entity set is not this application's DataWorkspace. It never quietly returns
             ' Nothing for a wrong type.
-            Return DirectCast(CObj(Me.Details.EntitySet.Details.DataService.Details.DataWorkspace), DataWorkspace)
+            Return DirectCast(Me.Details.EntitySet.Details.DataService.Details.DataWorkspace, DataWorkspace)
         End Get
     End Property
     

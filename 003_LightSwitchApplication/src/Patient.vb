@@ -39,12 +39,11 @@ Partial Public NotInheritable Class Patient
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private ReadOnly Property DataWorkspace() As Global.LightSwitchApplication.DataWorkspace
         Get
-            ' The inner DirectCast to Object lets this line compile whatever static type
-            ' Details.DataWorkspace has. The type check then happens at run time, and a workspace
+            ' DirectCast checks the type of Details.DataWorkspace at run time, and a workspace
             ' of another type throws InvalidCastException. The chain goes through
             ' Details.EntitySet, so it needs the entity to belong to a set. A Patient made with
             ' the parameterless constructor was given none.
-            Return DirectCast(DirectCast(Me.Details.EntitySet.Details.DataService.Details.DataWorkspace, Object), Global.LightSwitchApplication.DataWorkspace)
+            Return DirectCast(Me.Details.EntitySet.Details.DataService.Details.DataWorkspace, Global.LightSwitchApplication.DataWorkspace)
         End Get
     End Property
 
