@@ -42,10 +42,7 @@ Public NotInheritable Class TarifChildSetItem
     <System.Diagnostics.DebuggerNonUserCodeAttribute(), System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "11.0.0.0")> _
     Private ReadOnly Property Application() As Microsoft.LightSwitch.IApplication(Of DataWorkspace)
         Get
-            ' CType throws InvalidCastException if the running application is not an
-            ' IApplication(Of DataWorkspace). If Application.Current is Nothing, the result is
-            ' Nothing rather than an error.
-            Return CType(LightSwitchApplication.Application.Current, Microsoft.LightSwitch.IApplication(Of DataWorkspace))
+            Return LightSwitchApplication.Application.Current
         End Get
     End Property
 
@@ -53,9 +50,9 @@ Public NotInheritable Class TarifChildSetItem
     Private ReadOnly Property DataWorkspace() As DataWorkspace
         Get
             ' Returns the workspace that owns this entity's set, reached through Details,
-            ' EntitySet and DataService, not the one from Application. The final CType fails if
+            ' EntitySet and DataService, not the one from Application. The CType fails if
             ' that workspace is of another type.
-            Return CType(CType(Me.Details, Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of TarifChildSetItem, TarifChildSetItem.DetailsClass)).EntitySet.Details.DataService.Details.DataWorkspace, DataWorkspace)
+            Return CType(Me.Details.EntitySet.Details.DataService.Details.DataWorkspace, DataWorkspace)
         End Get
     End Property
 
