@@ -389,11 +389,7 @@ Public NotInheritable Class FreifelderFelder
             ''' FreifelderGruppe. The typed form comes from the getter below.
             ''' </summary>
             Private Shared Function _FreifelderGruppeCollection_GetCoreImplementationValue(ByVal d As DetailsClass) As Microsoft.LightSwitch.Internal.IEntityImplementation
-                Dim result As Microsoft.LightSwitch.Internal.IEntityImplementation
-                
-                result = d.ImplementationEntity.FreifelderGruppeCollection
-                
-                Return result
+                Return d.ImplementationEntity.FreifelderGruppeCollection
             End Function
             
             Private Shared Function _FreifelderGruppeCollection_GetImplementationValue(ByVal d As DetailsClass) As FreifelderGruppe

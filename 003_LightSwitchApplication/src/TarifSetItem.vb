@@ -814,7 +814,7 @@ Public NotInheritable Class TarifSetItem
             Private Shared Function _Zusammenfassung_ComputeValue( _
                 ByVal e As TarifSetItem) As String
 
-                Return CType(Nothing, String)
+                Return Nothing
 
             End Function
 
