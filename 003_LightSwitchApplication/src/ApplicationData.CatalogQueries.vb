@@ -9,16 +9,10 @@ Partial Public Class ApplicationData
 
     ''' <summary>
     ''' All lookups in this partial class share one pattern: wrap the arguments in an object array,
-    ''' create an invocation from the method stored in Details.Methods, cast it, and execute it. A
-    ''' method added by hand must follow the same casts, because Details.Methods exposes the members
-    ''' untyped for this purpose.
+    ''' create an invocation from the typed method in Details.Methods, and execute it.
     ''' </summary>
     Public Function QrySearchFreiFeldFelder(ByVal ParamFenstername As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of FreifelderFelder)
-        ' The outer CType gives the query method its typed CreateInvocation, and the inner one
-        ' types the result of Execute as a queryable of FreifelderFelder. If the type argument
-        ' here does not match the element type the query declares, the cast fails at run time with
-        ' InvalidCastException, not at compile time.
-        Return CType(CType(Details.Methods.QrySearchFreiFeldFelder, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, FreifelderFelder)).CreateInvocation(New Object() { ParamFenstername }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of FreifelderFelder))).Execute()
+        Return Me.Details.Methods.QrySearchFreiFeldFelder.CreateInvocation(New Object() { ParamFenstername }).Execute()
     End Function
 
 
@@ -27,7 +21,7 @@ Partial Public Class ApplicationData
     ''' not select a default row.
     ''' </summary>
     Public Function GarantSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Garant
-        Return CType(Details.Methods.GarantSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Garant)).Execute()
+        Return Me.Details.Methods.GarantSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     ''' <summary>
@@ -36,7 +30,7 @@ Partial Public Class ApplicationData
     ''' only where a missing row means the data is broken.
     ''' </summary>
     Public Function GarantSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Garant
-        Return CType(Details.Methods.GarantSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Garant)).Execute()
+        Return Me.Details.Methods.GarantSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function QrySearchGarant(ByVal ParamGarant_Nr As Global.System.Nullable(Of Integer), ByVal ParamNachname As String, ByVal ParamAdresse As String, ByVal ParamAdresse1 As String, ByVal ParamPlz As String, ByVal ParamOrt As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of Garant)
@@ -44,7 +38,7 @@ Partial Public Class ApplicationData
         ' parameters, because the invocation matches them by position, not by name. Swapping
         ' ParamAdresse and ParamAdresse1, or ParamPlz and ParamOrt, still compiles, since all are
         ' strings, but silently filters on the wrong field.
-        Return CType(CType(Details.Methods.QrySearchGarant, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, Garant)).CreateInvocation(New Object() { ParamGarant_Nr, ParamNachname, ParamAdresse, ParamAdresse1, ParamPlz, ParamOrt }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of Garant))).Execute()
+        Return Me.Details.Methods.QrySearchGarant.CreateInvocation(New Object() { ParamGarant_Nr, ParamNachname, ParamAdresse, ParamAdresse1, ParamPlz, ParamOrt }).Execute()
     End Function
 
 
@@ -53,11 +47,11 @@ Partial Public Class ApplicationData
     ''' absence is expected.
     ''' </summary>
     Public Function MitarbeiterSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Mitarbeiter
-        Return CType(Details.Methods.MitarbeiterSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Mitarbeiter)).Execute()
+        Return Me.Details.Methods.MitarbeiterSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function MitarbeiterSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Mitarbeiter
-        Return CType(Details.Methods.MitarbeiterSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Mitarbeiter)).Execute()
+        Return Me.Details.Methods.MitarbeiterSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     ''' <summary>
@@ -65,7 +59,7 @@ Partial Public Class ApplicationData
     ''' usual name order.
     ''' </summary>
     Public Function QryMitarbeiterSearch(ByVal ParamMitarbeiter_Nr As Global.System.Nullable(Of Integer), ByVal ParamVorname As String, ByVal ParamNachname As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of Mitarbeiter)
-        Return CType(CType(Details.Methods.QryMitarbeiterSearch, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, Mitarbeiter)).CreateInvocation(New Object() { ParamMitarbeiter_Nr, ParamVorname, ParamNachname }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of Mitarbeiter))).Execute()
+        Return Me.Details.Methods.QryMitarbeiterSearch.CreateInvocation(New Object() { ParamMitarbeiter_Nr, ParamVorname, ParamNachname }).Execute()
     End Function
 
 
@@ -74,20 +68,20 @@ Partial Public Class ApplicationData
     ''' lookups below.
     ''' </summary>
     Public Function MWSTSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As MWST
-        Return CType(Details.Methods.MWSTSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, MWST)).Execute()
+        Return Me.Details.Methods.MWSTSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function MWSTSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As MWST
-        Return CType(Details.Methods.MWSTSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, MWST)).Execute()
+        Return Me.Details.Methods.MWSTSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 
     Public Function MWSTDetailSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As MWSTDetail
-        Return CType(Details.Methods.MWSTDetailSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, MWSTDetail)).Execute()
+        Return Me.Details.Methods.MWSTDetailSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function MWSTDetailSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As MWSTDetail
-        Return CType(Details.Methods.MWSTDetailSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, MWSTDetail)).Execute()
+        Return Me.Details.Methods.MWSTDetailSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     ''' <summary>
@@ -96,7 +90,7 @@ Partial Public Class ApplicationData
     ''' it out.
     ''' </summary>
     Public Function QryMwstDetail(ByVal ParamId As Global.System.Nullable(Of Integer), ByVal ParamGültig_Ab As Global.System.Nullable(Of Date)) As Microsoft.LightSwitch.IDataServiceQueryable(Of MWSTDetail)
-        Return CType(CType(Details.Methods.QryMwstDetail, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, MWSTDetail)).CreateInvocation(New Object() { ParamId, ParamGültig_Ab }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of MWSTDetail))).Execute()
+        Return Me.Details.Methods.QryMwstDetail.CreateInvocation(New Object() { ParamId, ParamGültig_Ab }).Execute()
     End Function
 
 
@@ -105,23 +99,23 @@ Partial Public Class ApplicationData
     ''' narrow it further before reading it.
     ''' </summary>
     Public Function QryMwst(ByVal ParamBezeichnung As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of MWST)
-        Return CType(CType(Details.Methods.QryMwst, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, MWST)).CreateInvocation(New Object() { ParamBezeichnung }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of MWST))).Execute()
+        Return Me.Details.Methods.QryMwst.CreateInvocation(New Object() { ParamBezeichnung }).Execute()
     End Function
 
 
     Public Function MedikamenteSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Medikamente
-        Return CType(Details.Methods.MedikamenteSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Medikamente)).Execute()
+        Return Me.Details.Methods.MedikamenteSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function MedikamenteSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Medikamente
-        Return CType(Details.Methods.MedikamenteSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Medikamente)).Execute()
+        Return Me.Details.Methods.MedikamenteSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     ''' <summary>
     ''' Unlike the other searches, the numeric Medi_Nr comes last, after the two strings.
     ''' </summary>
     Public Function QryMedikamenteSearch(ByVal ParamErfassungscode As String, ByVal ParamBezeichnung As String, ByVal ParamMedi_Nr As Global.System.Nullable(Of Integer)) As Microsoft.LightSwitch.IDataServiceQueryable(Of Medikamente)
-        Return CType(CType(Details.Methods.QryMedikamenteSearch, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, Medikamente)).CreateInvocation(New Object() { ParamErfassungscode, ParamBezeichnung, ParamMedi_Nr }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of Medikamente))).Execute()
+        Return Me.Details.Methods.QryMedikamenteSearch.CreateInvocation(New Object() { ParamErfassungscode, ParamBezeichnung, ParamMedi_Nr }).Execute()
     End Function
 
 
@@ -129,25 +123,24 @@ Partial Public Class ApplicationData
     ''' There is no search query for payment terms, only lookup by Id.
     ''' </summary>
     Public Function ZahlungskonditionenSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Zahlungskonditionen
-        Return CType(Details.Methods.ZahlungskonditionenSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Zahlungskonditionen)).Execute()
+        Return Me.Details.Methods.ZahlungskonditionenSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function ZahlungskonditionenSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Zahlungskonditionen
-        Return CType(Details.Methods.ZahlungskonditionenSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Zahlungskonditionen)).Execute()
+        Return Me.Details.Methods.ZahlungskonditionenSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 
     ''' <summary>
     ''' The entity set is named TarifSet, but its element type is TarifSetItem, not TarifSet. New
-    ''' lookups on this set must use TarifSetItem in both the return type and the MethodInvocation
-    ''' type argument, or the cast fails.
+    ''' lookups on this set must use TarifSetItem as the return type.
     ''' </summary>
     Public Function TarifSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As TarifSetItem
-        Return CType(Details.Methods.TarifSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, TarifSetItem)).Execute()
+        Return Me.Details.Methods.TarifSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function TarifSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As TarifSetItem
-        Return CType(Details.Methods.TarifSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, TarifSetItem)).Execute()
+        Return Me.Details.Methods.TarifSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 
@@ -155,11 +148,11 @@ Partial Public Class ApplicationData
     ''' There is no search query for subtotals, only lookup by Id.
     ''' </summary>
     Public Function SubtotalSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Subtotal
-        Return CType(Details.Methods.SubtotalSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Subtotal)).Execute()
+        Return Me.Details.Methods.SubtotalSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function SubtotalSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Subtotal
-        Return CType(Details.Methods.SubtotalSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Subtotal)).Execute()
+        Return Me.Details.Methods.SubtotalSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 
@@ -167,11 +160,11 @@ Partial Public Class ApplicationData
     ''' Same naming split as TarifSet: the set TarifChildSet holds TarifChildSetItem.
     ''' </summary>
     Public Function TarifChildSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As TarifChildSetItem
-        Return CType(Details.Methods.TarifChildSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, TarifChildSetItem)).Execute()
+        Return Me.Details.Methods.TarifChildSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function TarifChildSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As TarifChildSetItem
-        Return CType(Details.Methods.TarifChildSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, TarifChildSetItem)).Execute()
+        Return Me.Details.Methods.TarifChildSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     ''' <summary>
@@ -179,51 +172,51 @@ Partial Public Class ApplicationData
     ''' a misordered call compiles and returns wrong matches.
     ''' </summary>
     Public Function QryTarifSearch(ByVal ParamErfassungscode As String, ByVal ParamTarifcode As String, ByVal ParamLeistung_D As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of TarifSetItem)
-        Return CType(CType(Details.Methods.QryTarifSearch, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, TarifSetItem)).CreateInvocation(New Object() { ParamErfassungscode, ParamTarifcode, ParamLeistung_D }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of TarifSetItem))).Execute()
+        Return Me.Details.Methods.QryTarifSearch.CreateInvocation(New Object() { ParamErfassungscode, ParamTarifcode, ParamLeistung_D }).Execute()
     End Function
 
 
     Public Function LaborSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Labor
-        Return CType(Details.Methods.LaborSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Labor)).Execute()
+        Return Me.Details.Methods.LaborSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function LaborSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Labor
-        Return CType(Details.Methods.LaborSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Labor)).Execute()
+        Return Me.Details.Methods.LaborSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 
     ''' <summary>
-    ''' The set LaborChildSet holds LaborChildSetItem. Keep the type argument in step with the
-    ''' return type.
+    ''' The set LaborChildSet holds LaborChildSetItem. Keep the return type in step with the
+    ''' type argument of Details.Methods.LaborChildSet_Single.
     ''' </summary>
     Public Function LaborChildSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As LaborChildSetItem
-        Return CType(Details.Methods.LaborChildSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, LaborChildSetItem)).Execute()
+        Return Me.Details.Methods.LaborChildSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function LaborChildSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As LaborChildSetItem
-        Return CType(Details.Methods.LaborChildSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, LaborChildSetItem)).Execute()
+        Return Me.Details.Methods.LaborChildSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function QryLaborSearch(ByVal ParamErfassungscode As String, ByVal ParamLaborcode As String, ByVal ParamLeistung As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of Labor)
-        Return CType(CType(Details.Methods.QryLaborSearch, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, Labor)).CreateInvocation(New Object() { ParamErfassungscode, ParamLaborcode, ParamLeistung }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of Labor))).Execute()
+        Return Me.Details.Methods.QryLaborSearch.CreateInvocation(New Object() { ParamErfassungscode, ParamLaborcode, ParamLeistung }).Execute()
     End Function
 
 
     Public Function Labor01Set_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Labor01
-        Return CType(Details.Methods.Labor01Set_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Labor01)).Execute()
+        Return Me.Details.Methods.Labor01Set_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function Labor01Set_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Labor01
-        Return CType(Details.Methods.Labor01Set_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Labor01)).Execute()
+        Return Me.Details.Methods.Labor01Set_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 
     Public Function LaborChild01Set_Single(ByVal Id As Global.System.Nullable(Of Integer)) As LaborChild01
-        Return CType(Details.Methods.LaborChild01Set_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, LaborChild01)).Execute()
+        Return Me.Details.Methods.LaborChild01Set_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function LaborChild01Set_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As LaborChild01
-        Return CType(Details.Methods.LaborChild01Set_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, LaborChild01)).Execute()
+        Return Me.Details.Methods.LaborChild01Set_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     ''' <summary>
@@ -232,25 +225,25 @@ Partial Public Class ApplicationData
     ''' switch which text it supplies.
     ''' </summary>
     Public Function QryLabor01Search(ByVal ParamErfassungscode As String, ByVal ParamLaborcode As String, ByVal ParamLeistung_D As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of Labor01)
-        Return CType(CType(Details.Methods.QryLabor01Search, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, Labor01)).CreateInvocation(New Object() { ParamErfassungscode, ParamLaborcode, ParamLeistung_D }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of Labor01))).Execute()
+        Return Me.Details.Methods.QryLabor01Search.CreateInvocation(New Object() { ParamErfassungscode, ParamLaborcode, ParamLeistung_D }).Execute()
     End Function
 
 
     Public Function Tarif01Set_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Tarif01
-        Return CType(Details.Methods.Tarif01Set_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Tarif01)).Execute()
+        Return Me.Details.Methods.Tarif01Set_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function Tarif01Set_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Tarif01
-        Return CType(Details.Methods.Tarif01Set_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Tarif01)).Execute()
+        Return Me.Details.Methods.Tarif01Set_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 
     Public Function TarifChild01Set_Single(ByVal Id As Global.System.Nullable(Of Integer)) As TarifChild01
-        Return CType(Details.Methods.TarifChild01Set_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, TarifChild01)).Execute()
+        Return Me.Details.Methods.TarifChild01Set_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function TarifChild01Set_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As TarifChild01
-        Return CType(Details.Methods.TarifChild01Set_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, TarifChild01)).Execute()
+        Return Me.Details.Methods.TarifChild01Set_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     ''' <summary>
@@ -259,7 +252,7 @@ Partial Public Class ApplicationData
     ''' three search strings.
     ''' </summary>
     Public Function QryTarif01Search(ByVal ParamErfassungscode As String, ByVal ParamTarifcode As String, ByVal ParamLeistung_D As String) As Microsoft.LightSwitch.IDataServiceQueryable(Of Tarif01)
-        Return CType(CType(Details.Methods.QryTarif01Search, Microsoft.LightSwitch.Details.Framework.CreateQueryMethod(Of ApplicationData, ApplicationData.DetailsClass, Tarif01)).CreateInvocation(New Object() { ParamErfassungscode, ParamTarifcode, ParamLeistung_D }), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, Microsoft.LightSwitch.IDataServiceQueryable(Of Tarif01))).Execute()
+        Return Me.Details.Methods.QryTarif01Search.CreateInvocation(New Object() { ParamErfassungscode, ParamTarifcode, ParamLeistung_D }).Execute()
     End Function
 
 
@@ -268,11 +261,11 @@ Partial Public Class ApplicationData
     ''' other Single and SingleOrDefault pairs.
     ''' </summary>
     Public Function ModusTarifSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As ModusTarif
-        Return CType(Details.Methods.ModusTarifSet_Single.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, ModusTarif)).Execute()
+        Return Me.Details.Methods.ModusTarifSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
     Public Function ModusTarifSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As ModusTarif
-        Return CType(Details.Methods.ModusTarifSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of ApplicationData, ApplicationData.DetailsClass, ModusTarif)).Execute()
+        Return Me.Details.Methods.ModusTarifSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
 
 End Class

@@ -311,11 +311,10 @@ Partial Public Class ApplicationData
     ''' </summary>
     Public Function PatientSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Patient
         ' The argument array is positional, so its order must match the parameters declared on
-        ' the PatientSet_Single method entry. The DirectCast target must carry Patient as its
-        ' result type, or the cast fails when it runs. Because the call goes through
+        ' the PatientSet_Single method entry. Because the call goes through
         ' CreateInvocation and Execute instead of filtering PatientSet directly, it passes
         ' through the service's own method handling for this query.
-        Return DirectCast(Me.Details.Methods.PatientSet_Single.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Patient)).Execute()
+        Return Me.Details.Methods.PatientSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -323,7 +322,7 @@ Partial Public Class ApplicationData
     ''' result before using it.
     ''' </summary>
     Public Function PatientSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Patient
-        Return DirectCast(Me.Details.Methods.PatientSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Patient)).Execute()
+        Return Me.Details.Methods.PatientSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -331,7 +330,7 @@ Partial Public Class ApplicationData
     ''' unknown.
     ''' </summary>
     Public Function ZipCodeSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.ZipCode
-        Return DirectCast(Me.Details.Methods.ZipCodeSet_Single.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.ZipCode)).Execute()
+        Return Me.Details.Methods.ZipCodeSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -339,7 +338,7 @@ Partial Public Class ApplicationData
     ''' members.
     ''' </summary>
     Public Function ZipCodeSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.ZipCode
-        Return DirectCast(Me.Details.Methods.ZipCodeSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.ZipCode)).Execute()
+        Return Me.Details.Methods.ZipCodeSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -347,7 +346,7 @@ Partial Public Class ApplicationData
     ''' unknown.
     ''' </summary>
     Public Function CountrySet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Country
-        Return DirectCast(Me.Details.Methods.CountrySet_Single.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Country)).Execute()
+        Return Me.Details.Methods.CountrySet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -355,7 +354,7 @@ Partial Public Class ApplicationData
     ''' members.
     ''' </summary>
     Public Function CountrySet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Country
-        Return DirectCast(Me.Details.Methods.CountrySet_SingleOrDefault.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Country)).Execute()
+        Return Me.Details.Methods.CountrySet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -363,7 +362,7 @@ Partial Public Class ApplicationData
     ''' unknown.
     ''' </summary>
     Public Function LanguageSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Language
-        Return DirectCast(Me.Details.Methods.LanguageSet_Single.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Language)).Execute()
+        Return Me.Details.Methods.LanguageSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -371,7 +370,7 @@ Partial Public Class ApplicationData
     ''' members.
     ''' </summary>
     Public Function LanguageSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Language
-        Return DirectCast(Me.Details.Methods.LanguageSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Language)).Execute()
+        Return Me.Details.Methods.LanguageSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -384,7 +383,7 @@ Partial Public Class ApplicationData
         ' The four values enter the array in the same order as the method's declared
         ' parameters. ParaNachName and ParaVorname are both strings, so swapping them would
         ' still compile but would search each name in the wrong field.
-        Return DirectCast(Me.Details.Methods.QryPatientSuchen.CreateInvocation(New Object() {ParaNachName, ParaVorname, ParaGeb_Datum, ParaPat_id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.Microsoft.LightSwitch.IDataServiceQueryable(Of Global.LightSwitchApplication.Patient))).Execute()
+        Return Me.Details.Methods.QryPatientSuchen.CreateInvocation(New Object() {ParaNachName, ParaVorname, ParaGeb_Datum, ParaPat_id}).Execute()
     End Function
     
     ''' <summary>
@@ -392,7 +391,7 @@ Partial Public Class ApplicationData
     ''' be unknown.
     ''' </summary>
     Public Function NumbersSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Numbers
-        Return DirectCast(Me.Details.Methods.NumbersSet_Single.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Numbers)).Execute()
+        Return Me.Details.Methods.NumbersSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -400,7 +399,7 @@ Partial Public Class ApplicationData
     ''' members.
     ''' </summary>
     Public Function NumbersSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.Numbers
-        Return DirectCast(Me.Details.Methods.NumbersSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.Numbers)).Execute()
+        Return Me.Details.Methods.NumbersSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -410,7 +409,7 @@ Partial Public Class ApplicationData
     Public Function QryNumbersSuchen(ByVal Name As String) As Global.Microsoft.LightSwitch.IDataServiceQueryable(Of Numbers)
         ' A single-element array, so the one value lines up with the method's one parameter.
         ' Adding a parameter to the query means extending this array in the same order.
-        Return DirectCast(Me.Details.Methods.QryNumbersSuchen.CreateInvocation(New Object() {Name}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.Microsoft.LightSwitch.IDataServiceQueryable(Of Global.LightSwitchApplication.Numbers))).Execute()
+        Return Me.Details.Methods.QryNumbersSuchen.CreateInvocation(New Object() {Name}).Execute()
     End Function
     
     ''' <summary>
@@ -418,7 +417,7 @@ Partial Public Class ApplicationData
     ''' the id may be unknown.
     ''' </summary>
     Public Function FreifelderGruppeSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.FreifelderGruppe
-        Return DirectCast(Me.Details.Methods.FreifelderGruppeSet_Single.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.FreifelderGruppe)).Execute()
+        Return Me.Details.Methods.FreifelderGruppeSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -426,7 +425,7 @@ Partial Public Class ApplicationData
     ''' members.
     ''' </summary>
     Public Function FreifelderGruppeSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.FreifelderGruppe
-        Return DirectCast(Me.Details.Methods.FreifelderGruppeSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.FreifelderGruppe)).Execute()
+        Return Me.Details.Methods.FreifelderGruppeSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -434,7 +433,7 @@ Partial Public Class ApplicationData
     ''' FreifelderFelderSet_SingleOrDefault if the id may be unknown.
     ''' </summary>
     Public Function FreifelderFelderSet_Single(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.FreifelderFelder
-        Return DirectCast(Me.Details.Methods.FreifelderFelderSet_Single.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.FreifelderFelder)).Execute()
+        Return Me.Details.Methods.FreifelderFelderSet_Single.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -442,7 +441,7 @@ Partial Public Class ApplicationData
     ''' members.
     ''' </summary>
     Public Function FreifelderFelderSet_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Global.LightSwitchApplication.FreifelderFelder
-        Return DirectCast(Me.Details.Methods.FreifelderFelderSet_SingleOrDefault.CreateInvocation(New Object() {Id}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.LightSwitchApplication.FreifelderFelder)).Execute()
+        Return Me.Details.Methods.FreifelderFelderSet_SingleOrDefault.CreateInvocation(New Object() {Id}).Execute()
     End Function
     
     ''' <summary>
@@ -450,9 +449,7 @@ Partial Public Class ApplicationData
     ''' what a Nothing or empty value matches is decided by the query definition.
     ''' </summary>
     Public Function QrySearchFreiFeldGruppe(ByVal ParamFenstername As String) As Global.Microsoft.LightSwitch.IDataServiceQueryable(Of FreifelderGruppe)
-        ' The result is cast to a queryable of FreifelderGruppe. If the query's declared
-        ' result type changes, this cast fails when it runs, not when it compiles.
-        Return DirectCast(Me.Details.Methods.QrySearchFreiFeldGruppe.CreateInvocation(New Object() {ParamFenstername}), Global.Microsoft.LightSwitch.Details.Framework.Base.MethodInvocation(Of Global.LightSwitchApplication.ApplicationData, Global.LightSwitchApplication.ApplicationData.DetailsClass, Global.Microsoft.LightSwitch.IDataServiceQueryable(Of Global.LightSwitchApplication.FreifelderGruppe))).Execute()
+        Return Me.Details.Methods.QrySearchFreiFeldGruppe.CreateInvocation(New Object() {ParamFenstername}).Execute()
     End Function
     
 End Class
