@@ -31,8 +31,7 @@ Partial Public NotInheritable Class Patient
             End Sub
             Private Shared Function _Id_GetImplementationValue(ByVal d As Patient.DetailsClass) As Integer
                 ' Reads straight from ImplementationEntity with no conversion or default applied.
-                Dim result As Integer = d.ImplementationEntity.Id
-                Return result
+                Return d.ImplementationEntity.Id
             End Function
             Private Shared Sub _Id_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As Integer)
                 ' Written through without a range or uniqueness check; duplicates and zero are not
@@ -69,8 +68,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _RowVersion_GetImplementationValue(ByVal d As Patient.DetailsClass) As Byte()
-                Dim result As Byte() = d.ImplementationEntity.RowVersion
-                Return result
+                Return d.ImplementationEntity.RowVersion
             End Function
             Private Shared Sub _RowVersion_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As Byte())
                 ' The array is assigned exactly as received, with no length or Nothing check.
@@ -104,8 +102,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Pat_id_GetImplementationValue(ByVal d As Patient.DetailsClass) As Integer
-                Dim result As Integer = d.ImplementationEntity.Pat_id
-                Return result
+                Return d.ImplementationEntity.Pat_id
             End Function
             Private Shared Sub _Pat_id_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As Integer)
                 ' Written through unchanged; any link between Pat_id and Id is not enforced here.
@@ -136,8 +133,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Anrede_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Anrede
-                Return result
+                Return d.ImplementationEntity.Anrede
             End Function
             Private Shared Sub _Anrede_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 ' Stored as given, with no trimming, case change or length limit, so leading and
@@ -166,8 +162,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Titel_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Titel
-                Return result
+                Return d.ImplementationEntity.Titel
             End Function
             Private Shared Sub _Titel_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Titel = v
@@ -194,8 +189,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Briefanrede_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Briefanrede
-                Return result
+                Return d.ImplementationEntity.Briefanrede
             End Function
             Private Shared Sub _Briefanrede_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Briefanrede = v
@@ -225,8 +219,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Nachname_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Nachname
-                Return result
+                Return d.ImplementationEntity.Nachname
             End Function
             Private Shared Sub _Nachname_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Nachname = v
@@ -252,8 +245,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Vorname_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Vorname
-                Return result
+                Return d.ImplementationEntity.Vorname
             End Function
             Private Shared Sub _Vorname_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Vorname = v
@@ -280,8 +272,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Adresse_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Adresse
-                Return result
+                Return d.ImplementationEntity.Adresse
             End Function
             Private Shared Sub _Adresse_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Adresse = v
@@ -308,8 +299,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Adresse1_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Adresse1
-                Return result
+                Return d.ImplementationEntity.Adresse1
             End Function
             Private Shared Sub _Adresse1_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Adresse1 = v
@@ -339,8 +329,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Tel_Privat_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Tel_Privat
-                Return result
+                Return d.ImplementationEntity.Tel_Privat
             End Function
             Private Shared Sub _Tel_Privat_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Tel_Privat = v
@@ -367,8 +356,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Tel_Geschäft_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Tel_Geschäft
-                Return result
+                Return d.ImplementationEntity.Tel_Geschäft
             End Function
             Private Shared Sub _Tel_Geschäft_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Tel_Geschäft = v
@@ -391,8 +379,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Fax_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Fax
-                Return result
+                Return d.ImplementationEntity.Fax
             End Function
             Private Shared Sub _Fax_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Fax = v
@@ -418,8 +405,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Handy_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Handy
-                Return result
+                Return d.ImplementationEntity.Handy
             End Function
             Private Shared Sub _Handy_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Handy = v
@@ -448,8 +434,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Email_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Email
-                Return result
+                Return d.ImplementationEntity.Email
             End Function
             Private Shared Sub _Email_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Email = v
@@ -476,8 +461,7 @@ Partial Public NotInheritable Class Patient
             ''' reading Value.
             ''' </summary>
             Private Shared Function _Geb_Datum_GetImplementationValue(ByVal d As Patient.DetailsClass) As Global.System.Nullable(Of Global.System.DateTime)
-                Dim result As Global.System.Nullable(Of Global.System.DateTime) = d.ImplementationEntity.Geb_Datum
-                Return result
+                Return d.ImplementationEntity.Geb_Datum
             End Function
             ''' <summary>
             ''' The parameter is nullable, so Nothing is an accepted input for an unknown birth date
@@ -511,8 +495,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Beruf_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Beruf
-                Return result
+                Return d.ImplementationEntity.Beruf
             End Function
             Private Shared Sub _Beruf_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Beruf = v
@@ -543,8 +526,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Soz_Vers_Nr_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Soz_Vers_Nr
-                Return result
+                Return d.ImplementationEntity.Soz_Vers_Nr
             End Function
             Private Shared Sub _Soz_Vers_Nr_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 ' Stored unchanged, with no trimming, so "123" and " 123" count as different
@@ -576,8 +558,7 @@ Partial Public NotInheritable Class Patient
             Private Shared Function _Diangnose1_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
                 ' Reads the Diangnose1 property of ImplementationEntity; the spelling has to match
                 ' there as well.
-                Dim result As String = d.ImplementationEntity.Diangnose1
-                Return result
+                Return d.ImplementationEntity.Diangnose1
             End Function
             Private Shared Sub _Diangnose1_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Diangnose1 = v
@@ -604,8 +585,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Diagnose2_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Diagnose2
-                Return result
+                Return d.ImplementationEntity.Diagnose2
             End Function
             Private Shared Sub _Diagnose2_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Diagnose2 = v
@@ -632,8 +612,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Diagnose3_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Diagnose3
-                Return result
+                Return d.ImplementationEntity.Diagnose3
             End Function
             Private Shared Sub _Diagnose3_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Diagnose3 = v
@@ -659,8 +638,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _Diagnose4_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.Diagnose4
-                Return result
+                Return d.ImplementationEntity.Diagnose4
             End Function
             Private Shared Sub _Diagnose4_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.Diagnose4 = v
@@ -694,8 +672,7 @@ Partial Public NotInheritable Class Patient
             ''' unknown case the same as False.
             ''' </summary>
             Private Shared Function _Exitus_GetImplementationValue(ByVal d As Patient.DetailsClass) As Global.System.Nullable(Of Boolean)
-                Dim result As Global.System.Nullable(Of Boolean) = d.ImplementationEntity.Exitus
-                Return result
+                Return d.ImplementationEntity.Exitus
             End Function
             Private Shared Sub _Exitus_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As Global.System.Nullable(Of Boolean))
                 d.ImplementationEntity.Exitus = v
@@ -726,8 +703,7 @@ Partial Public NotInheritable Class Patient
             ''' this flag must decide what Nothing means.
             ''' </summary>
             Private Shared Function _Eltern_Adresse_Verwenden_GetImplementationValue(ByVal d As Patient.DetailsClass) As Global.System.Nullable(Of Boolean)
-                Dim result As Global.System.Nullable(Of Boolean) = d.ImplementationEntity.Eltern_Adresse_Verwenden
-                Return result
+                Return d.ImplementationEntity.Eltern_Adresse_Verwenden
             End Function
             Private Shared Sub _Eltern_Adresse_Verwenden_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As Global.System.Nullable(Of Boolean))
                 d.ImplementationEntity.Eltern_Adresse_Verwenden = v
@@ -758,8 +734,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _e_Anrede_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.e_Anrede
-                Return result
+                Return d.ImplementationEntity.e_Anrede
             End Function
             Private Shared Sub _e_Anrede_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.e_Anrede = v
@@ -785,8 +760,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _e_Titel_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.e_Titel
-                Return result
+                Return d.ImplementationEntity.e_Titel
             End Function
             Private Shared Sub _e_Titel_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.e_Titel = v
@@ -812,8 +786,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _e_Briefanrede_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.e_Briefanrede
-                Return result
+                Return d.ImplementationEntity.e_Briefanrede
             End Function
             Private Shared Sub _e_Briefanrede_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 d.ImplementationEntity.e_Briefanrede = v
@@ -839,8 +812,7 @@ Partial Public NotInheritable Class Patient
 
             End Sub
             Private Shared Function _e_Vorname_GetImplementationValue(ByVal d As Patient.DetailsClass) As String
-                Dim result As String = d.ImplementationEntity.e_Vorname
-                Return result
+                Return d.ImplementationEntity.e_Vorname
             End Function
             Private Shared Sub _e_Vorname_SetImplementationValue(ByVal d As Patient.DetailsClass, ByVal v As String)
                 ' Written through unchanged, with no trimming or length check.
