@@ -50,7 +50,7 @@ Public Class ServerNumberingTests
     End Sub
 
     <Fact>
-    Public Sub GuarantorsAndStaffShareTheGuarantorCounter()
+    Public Sub GuarantorsAndStaffTakeTheirOwnCounters()
         Counter("GAR_ID", 100)
         Counter("MIT_ID", 7)
         Dim staff As New Mitarbeiter(_ws.ApplicationData.MitarbeiterSet) With {.Nachname = "Meier"}
@@ -58,13 +58,14 @@ Public Class ServerNumberingTests
         Dim guarantor As New Garant(_ws.ApplicationData.GarantSet) With {.Nachname = "Versicherung AG"}
         _ws.ApplicationData.SaveChanges()
 
-        Assert.Equal(101, staff.Mitarbeiter_Nr)
-        Assert.Equal(102, guarantor.Garant_Nr)
+        Assert.Equal(8, staff.Mitarbeiter_Nr)
+        Assert.Equal(101, guarantor.Garant_Nr)
     End Sub
 
     <Fact>
     Public Sub AGuarantorCounterWithoutNumberLeavesTheNumbersEmpty()
         Counter("GAR_ID", Nothing)
+        Counter("MIT_ID", Nothing)
         Dim guarantor As New Garant(_ws.ApplicationData.GarantSet) With {.Nachname = "Versicherung AG"}
         Dim staff As New Mitarbeiter(_ws.ApplicationData.MitarbeiterSet) With {.Nachname = "Meier"}
         _ws.ApplicationData.SaveChanges()

@@ -53,7 +53,7 @@ Namespace LightSwitchApplication
 
         Private Sub MitarbeiterSet_Inserting(entity As Mitarbeiter)
             'Füllung des Mitarbeiter Nr.
-            Dim vergabeId As Numbers = (From s In DataWorkspace.ApplicationData.QryNumbersSuchen("GAR_ID") Select s).FirstOrDefault
+            Dim vergabeId As Numbers = (From s In DataWorkspace.ApplicationData.QryNumbersSuchen("MIT_ID") Select s).FirstOrDefault
             If IsNothing(vergabeId) = False Then
                 entity.Numbers = vergabeId
 
